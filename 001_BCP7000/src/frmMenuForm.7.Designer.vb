@@ -1,0 +1,4 @@
+Partial Class frmMenuForm
+    Inherits System.Windows.Forms.Form
+
+End Class
