@@ -1,0 +1,26 @@
+#!/usr/bin/env bash
+# Builds everything and runs all tests under Mono: the terminal stand-in on its own port
+# (/dev/ttyUSB9), a second port where nothing answers, and an Xvfb display when none is set.
+# Prints the xunit console runner's output; exits non-zero when a test fails.
+set -u
+top=$(cd "$(dirname "$0")/.." && pwd)
+cd "$top"
+dotnet build tests/BCP7000.Tests/BCP7000.Tests.vbproj -nologo -v q || exit 1
+dotnet build stubs/terminal/Terminal.vbproj -nologo -v q || exit 1
+
+export PORT=/dev/ttyUSB9 STATE=/tmp/bcp7000-test-terminal SILENT_PORT=/tmp/bcp7000-test-silent
+export RECORDS=$top/stubs/terminal/records.txt
+pids=()
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & pids+=($!)
+  export DISPLAY=:97
+fi
+stubs/terminal.sh > /tmp/bcp7000-test-terminal.log 2>&1 & pids+=($!)
+socat pty,raw,echo=0,link=$SILENT_PORT pty,raw,echo=0,link=$SILENT_PORT.other & pids+=($!)
+trap 'kill "${pids[@]}" 2>/dev/null' EXIT
+for _ in $(seq 100); do [ -e "$STATE/tty" ] && [ -e "$SILENT_PORT" ] && break; sleep 0.1; done
+sleep 1
+
+runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+LD_PRELOAD=$top/stubs/bin/ttyshim.so MONO_IOMAP=all mono "$runner" \
+  tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.dll -parallel none -noshadow
