@@ -22,5 +22,5 @@ for _ in $(seq 100); do [ -e "$STATE/tty" ] && [ -e "$SILENT_PORT" ] && break; s
 sleep 1
 
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-LD_PRELOAD=$top/stubs/bin/ttyshim.so MONO_IOMAP=all mono "$runner" \
+LD_PRELOAD=$top/stubs/bin/ttyshim.so MONO_IOMAP=all timeout 900 mono "$runner" \
   tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.dll -parallel none -noshadow

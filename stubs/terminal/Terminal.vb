@@ -11,7 +11,9 @@ Module Terminal
     Const ACK As Byte = &H6
     Const NAK As Byte = &H15
 
-    Dim Port As IO.FileStream
+    ' One stream a direction: the reading thread and the replies never share a FileStream buffer.
+    Dim PortIn As IO.FileStream
+    Dim PortOut As IO.FileStream
     Dim Incoming As New Concurrent.BlockingCollection(Of Byte)
     Dim StateDir As String
     Dim Version As String
@@ -22,7 +24,8 @@ Module Terminal
     Dim Users(1023) As Byte
 
     Sub Main(ByVal args() As String)
-        Port = New IO.FileStream(args(0), IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite, 1)
+        PortIn = New IO.FileStream(args(0), IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite, 1)
+        PortOut = New IO.FileStream(args(0), IO.FileMode.Open, IO.FileAccess.Write, IO.FileShare.ReadWrite, 1)
         StateDir = args(1)
         Version = args(2)
         DataFile = args(3)
@@ -39,7 +42,7 @@ Module Terminal
     Private Sub ReadPort()
         Dim B As Integer
         Do
-            B = Port.ReadByte()
+            B = PortIn.ReadByte()
             If B < 0 Then Threading.Thread.Sleep(10) Else Incoming.Add(CByte(B))
         Loop
     End Sub
@@ -56,8 +59,8 @@ Module Terminal
     End Function
 
     Private Sub Send(ByVal Data() As Byte)
-        Port.Write(Data, 0, Data.Length)
-        Port.Flush()
+        PortOut.Write(Data, 0, Data.Length)
+        PortOut.Flush()
     End Sub
 
     Private Sub Report(ByVal Letter As String, ByVal Data() As Byte)
