@@ -12,8 +12,10 @@ export PORT=/dev/ttyUSB9 STATE=/tmp/bcp7000-test-terminal SILENT_PORT=/tmp/bcp70
 export RECORDS=$top/stubs/terminal/records.txt
 pids=()
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 & pids+=($!)
-  export DISPLAY=:97
+  # Xvfb picks a free display and writes its number once it is ready.
+  Xvfb -displayfd 3 -screen 0 1280x1024x24 3>/tmp/bcp7000-test-display >/dev/null 2>&1 & pids+=($!)
+  for _ in $(seq 100); do [ -s /tmp/bcp7000-test-display ] && break; sleep 0.1; done
+  export DISPLAY=:$(cat /tmp/bcp7000-test-display)
 fi
 stubs/terminal.sh > /tmp/bcp7000-test-terminal.log 2>&1 & pids+=($!)
 socat pty,raw,echo=0,link=$SILENT_PORT pty,raw,echo=0,link=$SILENT_PORT.other & pids+=($!)
@@ -23,4 +25,4 @@ sleep 1
 
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 LD_PRELOAD=$top/stubs/bin/ttyshim.so MONO_IOMAP=all timeout 900 mono "$runner" \
-  tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.dll -parallel none -noshadow
+  tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.dll -parallel none -noshadow "$@"

@@ -123,6 +123,20 @@ Public Class frmMain
         End If
     End Sub
 
+    Private Sub frmMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        StartX = e.X
+        StartY = e.Y
+    End Sub
+
+    ''' <summary>
+    ''' The power key opens the popup menu that holds every command of the program.
+    ''' </summary>
+    Private Sub btPower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        btPower.Left += 1
+        btPower.Top += 1
+        PopupMenuStrip.Show(btPower, e.Location)
+    End Sub
+
     Private Sub btPower_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btPower.MouseUp
         If e.Button = MouseButtons.Left Then
             btPower.Left -= 1
@@ -217,6 +231,8 @@ Public Class frmMain
             ShapeFirst.AddLine(14, 7, 11, 7)
             ShapeFirst.AddLine(11, 7, 4, 14)
             ShapeFirst.AddLine(4, 14, 0, 20)
+            ' The outline ends where it starts; Mono's region of an open figure is empty.
+            ShapeFirst.CloseFigure()
             ' Clips the window to the device outline, so clicks outside it pass through.
             Me.Region = New Region(ShapeFirst)
         End If

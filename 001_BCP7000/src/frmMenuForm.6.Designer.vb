@@ -786,7 +786,7 @@ Partial Class frmMenuForm
         'frmMenuForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.SeaGreen
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch

@@ -82,18 +82,6 @@ Public Class ControlBCP7000Tests
         Assert.Equal({CByte(100)}, Received("T"))
     End Sub
 
-    ''' <summary>
-    ''' Six files U1..U6 of 64 KiB; file j holds byte (i + j) Mod 251 at offset i.
-    ''' </summary>
-    Private Function KernelFolder() As String
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "kernel-" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(Folder)
-        For J As Integer = 1 To 6
-            IO.File.WriteAllBytes(IO.Path.Combine(Folder, "U" & J & ".pkb"), Enumerable.Range(0, &H10000).Select(Function(I) CByte((I + J) Mod 251)).ToArray())
-        Next
-        Return Folder
-    End Function
-
     <Fact>
     Public Sub UpdateKernalSendsEachFileReversedAndInverted()
         Forget("I")
@@ -128,19 +116,14 @@ Public Class ControlBCP7000Tests
     End Sub
 
     ''' <summary>
-    ''' An empty table skips the login and opens the user list; the list filled there goes back
-    ''' inverted, 16 bytes a user: the ID padded with zeros, then 0 for Admin or 1 for User. The
-    ''' next call then asks for an ID, and a User's ID may only be changed.
+    ''' An Admin's login (or an empty table) opens the user list, and the list filled there goes
+    ''' back inverted, 16 bytes a user: the ID padded with zeros, then 0 for Admin or 1 for User. A
+    ''' User's login may only change its ID, and four unknown IDs are refused.
     ''' </summary>
     <Fact>
     Public Sub UserListEditsTheTerminalsUserTable()
         Dim Table() As Byte
-        Using New Modal(Sub(F)
-                            Dim Grid = CType(F.Controls("DataGridView1"), DataGridView)
-                            Grid.Rows.Add("123", "Admin")
-                            Grid.Rows.Add("456", "User")
-                            Modal.Press(F, "OK")
-                        End Sub)
+        Using New Modal(UserTable())
             Forget("h")
             Assert.Equal("OK", Ctrl.UserList(""))
             Table = Received("h").Select(Function(B) CByte(B Xor &HFF)).ToArray()
@@ -151,16 +134,17 @@ Public Class ControlBCP7000Tests
         Assert.Equal(1, Table(31))
         Assert.All(Table.Skip(32), Sub(B) Assert.Equal(0, B))
 
-        Using New Modal(Sub(F)
-                            F.Controls.OfType(Of TextBox)().First().Text = IIf(F.Text = "Login", "456", "789")
-                            Modal.Press(F, "OK")
-                        End Sub)
+        Using New Modal(UserTable("456"))
             Forget("h")
             Assert.Equal("OK", Ctrl.UserList(""))
             Table = Received("h").Select(Function(B) CByte(B Xor &HFF)).ToArray()
         End Using
         Assert.Equal("789", Text.Encoding.ASCII.GetString(Table, 16, 3))
         Assert.Equal(1, Table(31))
+
+        Using New Modal(UserTable("999"))
+            Assert.Equal("Invalid ID", Ctrl.UserList(""))
+        End Using
     End Sub
 
     <Fact>

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Answers the modal boxes that the code under test opens. A WinForms timer on the test's thread
-''' ticks inside their modal loop: a message box is answered with the button Reply names (else
-''' OK) and its text kept in Messages; any other modal form goes to Answer once.
+''' ticks inside their modal loop and posts the answer to each new modal form, so an answer may open
+''' further boxes: a message box is answered with the button Reply names (else Yes, else OK) and
+''' its text kept in Messages; any other modal form goes to Answer.
 ''' </summary>
 Friend Class Modal
     Implements IDisposable
@@ -12,23 +13,27 @@ Friend Class Modal
     Private ReadOnly Answered As New HashSet(Of Form)
     Public ReadOnly Messages As New List(Of String)
 
-    Public Sub New(Optional ByVal Answer As Action(Of Form) = Nothing, Optional ByVal Reply As String = "OK")
+    Public Sub New(Optional ByVal Answer As Action(Of Form) = Nothing, Optional ByVal Reply As String = "Yes")
         Me.Answer = Answer
         Me.Reply = Reply
         Clock.Start()
     End Sub
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        Answered.RemoveWhere(Function(F) Not F.Visible)
         For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not F.Modal OrElse Not F.Visible OrElse Not Answered.Add(F) Then Continue For
-            Dim Text = F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            If Text IsNot Nothing Then
-                Messages.Add(CStr(Text.GetValue(F)).Trim())
-                If Not Press(F, Reply) Then Press(F, "OK")
-            ElseIf Answer IsNot Nothing Then
-                Answer(F)
-            End If
+            If F.Modal AndAlso F.Visible AndAlso Answered.Add(F) Then F.BeginInvoke(New Action(Of Form)(AddressOf Handle), F)
         Next
+    End Sub
+
+    Private Sub Handle(ByVal F As Form)
+        Dim Text = F.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Text IsNot Nothing Then
+            Messages.Add(CStr(Text.GetValue(F)).Trim())
+            If Not Press(F, Reply) AndAlso Not Press(F, "Yes") Then Press(F, "OK")
+        ElseIf Answer IsNot Nothing Then
+            Answer(F)
+        End If
     End Sub
 
     ''' <summary>
@@ -43,6 +48,17 @@ Friend Class Modal
             If Press(C, Caption) Then Return True
         Next
         Return False
+    End Function
+
+    ''' <summary>
+    ''' An answer for a file or folder dialog: types Path as the file name and confirms.
+    ''' </summary>
+    Public Shared Function Choose(ByVal Path As String) As Action(Of Form)
+        Return Sub(F)
+                   Dim Name = F.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(C) C.DropDownStyle <> ComboBoxStyle.DropDownList)
+                   If Name IsNot Nothing Then Name.Text = Path
+                   If Not Press(F, "Save") AndAlso Not Press(F, "Open") Then Press(F, "OK")
+               End Sub
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -26,6 +26,36 @@ Friend Module Terminal
     End Function
 
     ''' <summary>
+    ''' Answers UserList's boxes: the login with LoginID, the user list with 123 as Admin and 456 as
+    ''' User, a new ID with 789.
+    ''' </summary>
+    Public Function UserTable(Optional ByVal LoginID As String = "123") As Action(Of Form)
+        Return Sub(F)
+                   If TypeOf F Is sfrmUserList Then
+                       Dim Grid = CType(F.Controls("DataGridView1"), DataGridView)
+                       Grid.Rows.Clear()
+                       Grid.Rows.Add("123", "Admin")
+                       Grid.Rows.Add("456", "User")
+                   Else
+                       F.Controls.OfType(Of TextBox)().First().Text = IIf(F.Text = "Login", LoginID, "789")
+                   End If
+                   Modal.Press(F, "OK")
+               End Sub
+    End Function
+
+    ''' <summary>
+    ''' A folder with six kernel files U1..U6 of 64 KiB; file j holds byte (i + j) Mod 251 at offset i.
+    ''' </summary>
+    Public Function KernelFolder() As String
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "kernel-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Folder)
+        For J As Integer = 1 To 6
+            IO.File.WriteAllBytes(IO.Path.Combine(Folder, "U" & J & ".pkb"), Enumerable.Range(0, &H10000).Select(Function(I) CByte((I + J) Mod 251)).ToArray())
+        Next
+        Return Folder
+    End Function
+
+    ''' <summary>
     ''' Fills the template in MMS with a different value in every field that a template file holds.
     ''' </summary>
     Public Sub FillTemplate()
