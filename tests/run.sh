@@ -25,4 +25,4 @@ sleep 1
 
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 LD_PRELOAD=$top/stubs/bin/ttyshim.so MONO_IOMAP=all timeout 900 mono "$runner" \
-  tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.dll -parallel none -noshadow "$@"
+  tests/BCP7000.Tests/bin/Debug/net48/BCP7000.Tests.exe -parallel none -noshadow "$@"

@@ -53,7 +53,7 @@ Partial Public Class frmMenuForm
     ''' SelectedIndex raises their handlers, and those would otherwise save the still-blank controls
     ''' over dMenu(0) and dForm(0).
     ''' </summary>
-    Private Sub frmMenuForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub frmMenuForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         mFirstForm = True
         mFirst = True
         CurrentMenu = 0

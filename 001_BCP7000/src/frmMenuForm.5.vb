@@ -93,7 +93,7 @@ Partial Public Class frmMenuForm
         If mKeyC <> "" Then
             Select Case mNo
                 Case "45"
-                    TextBox9.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox9.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     ' The new value is already in the box when this check runs. On a duplicate the
                     ' box is emptied, not restored, so the previous code ID is lost. Focus then
@@ -104,7 +104,7 @@ Partial Public Class frmMenuForm
                         TextBox9.Focus()
                     End If
                 Case "46"
-                    TextBox10.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox10.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox10.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -112,7 +112,7 @@ Partial Public Class frmMenuForm
                         TextBox10.Focus()
                     End If
                 Case "47"
-                    TextBox11.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox11.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox11.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -120,7 +120,7 @@ Partial Public Class frmMenuForm
                         TextBox11.Focus()
                     End If
                 Case "48"
-                    TextBox12.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox12.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox12.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -128,7 +128,7 @@ Partial Public Class frmMenuForm
                         TextBox12.Focus()
                     End If
                 Case "49"
-                    TextBox13.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox13.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox13.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -136,7 +136,7 @@ Partial Public Class frmMenuForm
                         TextBox13.Focus()
                     End If
                 Case "50"
-                    TextBox14.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox14.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox14.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -144,7 +144,7 @@ Partial Public Class frmMenuForm
                         TextBox14.Focus()
                     End If
                 Case "51"
-                    TextBox15.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox15.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox15.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -152,7 +152,7 @@ Partial Public Class frmMenuForm
                         TextBox15.Focus()
                     End If
                 Case "52"
-                    TextBox16.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox16.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox16.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -160,7 +160,7 @@ Partial Public Class frmMenuForm
                         TextBox16.Focus()
                     End If
                 Case "53"
-                    TextBox17.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox17.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox17.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -168,7 +168,7 @@ Partial Public Class frmMenuForm
                         TextBox17.Focus()
                     End If
                 Case "54"
-                    TextBox18.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox18.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox18.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -176,7 +176,7 @@ Partial Public Class frmMenuForm
                         TextBox18.Focus()
                     End If
                 Case "55"
-                    TextBox19.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox19.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox19.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -184,7 +184,7 @@ Partial Public Class frmMenuForm
                         TextBox19.Focus()
                     End If
                 Case "56"
-                    TextBox20.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox20.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox20.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -192,7 +192,7 @@ Partial Public Class frmMenuForm
                         TextBox20.Focus()
                     End If
                 Case "57"
-                    TextBox21.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox21.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox21.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -200,7 +200,7 @@ Partial Public Class frmMenuForm
                         TextBox21.Focus()
                     End If
                 Case "58"
-                    TextBox22.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox22.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox22.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)
@@ -208,7 +208,7 @@ Partial Public Class frmMenuForm
                         TextBox22.Focus()
                     End If
                 Case "59"
-                    TextBox23.Text = IIf(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
+                    TextBox23.Text = If(mKeyC.Length > 2, mKeyC.Substring(0, 2), mKeyC)
 
                     If CompareText(mNo, TextBox23.Text) = True Then
                         MsgBox("Code ID may not duplicate !! ", MsgBoxStyle.Exclamation)

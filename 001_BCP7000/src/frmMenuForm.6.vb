@@ -28,9 +28,9 @@ Partial Public Class frmMenuForm
     Private WithEvents tbItem8 As System.Windows.Forms.TextBox
 
     Private Sub SaveCurrentMenu()
-        ' Entries 0 to 9 are stored as they are, and from entry 10 on the index is shifted by 119,
-        ' so entry 10 is stored as 129. No selection stores -1 unchanged.
-        dMenu(CurrentMenu).Esc = IIf(cbMenuESC.SelectedIndex > 9, cbMenuESC.SelectedIndex + 119, cbMenuESC.SelectedIndex)
+        ' Entries 0 to 10 are stored as they are, and from entry 11 on the index is shifted by 118,
+        ' so entry 11 (Form1) is stored as 129, as in the item lists. No selection stores -1.
+        dMenu(CurrentMenu).Esc = IIf(cbMenuESC.SelectedIndex > 10, cbMenuESC.SelectedIndex + 118, cbMenuESC.SelectedIndex)
 
         dMenu(CurrentMenu).Caption = tbCaption.Text
 
@@ -44,8 +44,7 @@ Partial Public Class frmMenuForm
         ' goes with tbItem1 and cbNext1.
         dMenu(CurrentMenu).Item(0) = tbItem1.Text
         ' The item lists keep entries 0 to 10 as they are and shift later ones by 118, so entry 11
-        ' is stored as 129, the same value the ESC list gives its entry 10. No selection stores
-        ' -1.
+        ' is stored as 129. No selection stores -1.
         dMenu(CurrentMenu).NextItem(0) = IIf(cbNext1.SelectedIndex > 10, cbNext1.SelectedIndex + 118, cbNext1.SelectedIndex)
         dMenu(CurrentMenu).Item(1) = tbItem2.Text
         dMenu(CurrentMenu).NextItem(1) = IIf(cbNext2.SelectedIndex > 10, cbNext2.SelectedIndex + 118, cbNext2.SelectedIndex)

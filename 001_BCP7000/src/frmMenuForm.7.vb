@@ -203,6 +203,50 @@ Partial Public Class frmMenuForm
         Button41.Image = ImageList1.Images(1)
     End Sub
 
+    Private Sub RadioButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.Click
+        TextBox4.Enabled = True
+        Button40.Enabled = True
+
+        TextBox3.Enabled = False
+        Button39.Enabled = False
+
+        Button40.Image = ImageList1.Images(1)
+        Button39.Image = ImageList1.Images(0)
+    End Sub
+
+    Private Sub RadioButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.Click
+        TextBox4.Enabled = False
+        Button40.Enabled = False
+
+        TextBox3.Enabled = True
+        Button39.Enabled = True
+
+        Button40.Image = ImageList1.Images(0)
+        Button39.Image = ImageList1.Images(1)
+    End Sub
+
+    Private Sub RadioButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click
+        TextBox8.Enabled = True
+        Button61.Enabled = True
+
+        TextBox7.Enabled = False
+        Button60.Enabled = False
+
+        Button61.Image = ImageList1.Images(1)
+        Button60.Image = ImageList1.Images(0)
+    End Sub
+
+    Private Sub RadioButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.Click
+        TextBox8.Enabled = False
+        Button61.Enabled = False
+
+        TextBox7.Enabled = True
+        Button60.Enabled = True
+
+        Button61.Image = ImageList1.Images(0)
+        Button60.Image = ImageList1.Images(1)
+    End Sub
+
     ''' <summary>
     ''' The child boxes keep their Checked values while disabled. Only Enabled follows the parent.
     ''' </summary>
@@ -280,6 +324,56 @@ Partial Public Class frmMenuForm
         End If
     End Sub
 
+
+    Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox76.CheckedChanged
+        If CheckBox76.Checked Then
+            CheckBox75.Enabled = True
+            CheckBox74.Enabled = True
+            CheckBox87.Enabled = True
+        Else
+            CheckBox75.Enabled = False
+            CheckBox74.Enabled = False
+            CheckBox87.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckBox80_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox80.CheckedChanged
+        If CheckBox80.Checked Then
+            CheckBox79.Enabled = True
+            CheckBox78.Enabled = True
+            CheckBox77.Enabled = True
+            GroupBox14.Enabled = True
+        Else
+            CheckBox79.Enabled = False
+            CheckBox78.Enabled = False
+            CheckBox77.Enabled = False
+            GroupBox14.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckBox83_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox83.CheckedChanged
+        If CheckBox83.Checked Then
+            CheckBox82.Enabled = True
+            CheckBox81.Enabled = True
+            GroupBox15.Enabled = True
+        Else
+            CheckBox82.Enabled = False
+            CheckBox81.Enabled = False
+            GroupBox15.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckBox86_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox86.CheckedChanged
+        If CheckBox86.Checked Then
+            CheckBox85.Enabled = True
+            CheckBox84.Enabled = True
+            GroupBox16.Enabled = True
+        Else
+            CheckBox85.Enabled = False
+            CheckBox84.Enabled = False
+            GroupBox16.Enabled = False
+        End If
+    End Sub
 
 #End Region
 End Class

@@ -7,7 +7,7 @@ Public Class ControlBCP7000Tests
 
     <Fact>
     Public Sub DownloadProgramSendsTheTemplateFileInItsFixedLayout()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         FillTemplate()
         Assert.True(SaveCurrentVal(File))
         Forget("M")
@@ -171,7 +171,7 @@ Public Class ControlBCP7000Tests
 
     <Fact>
     Public Sub ShortTemplateOrMissingKernelFileSendsNothing()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         IO.File.WriteAllText(File, "00,Main,01,")
         Assert.False(Ctrl.DownloadProgram("", File))
 

@@ -3,36 +3,17 @@
 ''' fields and buttons against the terminal stand-in.
 ''' </summary>
 Public Class DialogTests
-    Implements IDisposable
-
-    Private ReadOnly Main As New frmMain
+    Inherits ProgramWindow
 
     Public Sub New()
-        Main.Show()
         MyCOMPort = Terminal.Port
         cBaudRate = 19200
         mPswdM = False
     End Sub
 
-    ''' <summary>
-    ''' Disposes the main window and the dialogs' default instances, so each test opens them anew
-    ''' and no finalizer is left to dispose a form when the test domain unloads.
-    ''' </summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Dim Forms As Object = Global.BCP7000.My.MyProject.Forms
-        For Each Instance In Forms.GetType().GetProperties().Where(Function(P) GetType(Form).IsAssignableFrom(P.PropertyType))
-            Instance.SetValue(Forms, Nothing)
-        Next
-        Main.Dispose()
-    End Sub
-
-    Private Sub Command(ByVal Name As String)
-        Part(Of ToolStripMenuItem)(Main, Name).PerformClick()
-    End Sub
-
     <Fact>
     Public Sub DownloadProgramSendsWhatTheDriverSendsForTheTemplate()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         FillTemplate()
         mModified = True
         Assert.True(SaveCurrentVal(File))
@@ -54,7 +35,7 @@ Public Class DialogTests
     ''' </summary>
     <Fact>
     Public Sub SettingTestsTheBuzzerKeepsDtsFilesAndDownloads()
-        Dim Dts As String = IO.Path.GetTempFileName() & ".dts"
+        Dim Dts As String = Scratch(".dts")
         Dim Opened As Integer
         Forget("T") : Forget("S")
         Using Boxes As New Modal(Sub(F)
@@ -150,7 +131,7 @@ Public Class DialogTests
     ''' </summary>
     <Fact>
     Public Sub ReceiveDataWritesTheDataFileAndShowsTheRecords()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         Dim Records() As Byte = IO.File.ReadAllBytes(Environment.GetEnvironmentVariable("RECORDS"))
         Dim Grid As New List(Of Size)
         Using Boxes As New Modal(Sub(F)

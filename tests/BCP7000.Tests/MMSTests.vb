@@ -4,7 +4,7 @@
 Public Class MMSTests
     <Fact>
     Public Sub SaveCurrentValThenLoadValKeepsEveryField()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         FillTemplate()
         Dim Menus() As MenuArchive = dMenu.ToArray()
         Dim Forms() As FormArchive = dForm.ToArray()
@@ -40,7 +40,7 @@ Public Class MMSTests
 
     <Fact>
     Public Sub LoadValOfABrokenFileKeepsTheTemplate()
-        Dim File As String = IO.Path.GetTempFileName()
+        Dim File As String = Scratch()
         Assert.True(SetDefaultVal())
         IO.File.WriteAllText(File, "00,Main,01,")
         Assert.False(LoadVal(File))

@@ -11,6 +11,7 @@ Friend Class Modal
     Private ReadOnly Answer As Action(Of Form)
     Private ReadOnly Reply As String
     Private ReadOnly Answered As New HashSet(Of Form)
+    Private Failure As Exception
     Public ReadOnly Messages As New List(Of String)
 
     Public Sub New(Optional ByVal Answer As Action(Of Form) = Nothing, Optional ByVal Reply As String = "Yes")
@@ -20,9 +21,12 @@ Friend Class Modal
     End Sub
 
     Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
-        Answered.RemoveWhere(Function(F) Not F.Visible)
         For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If F.Modal AndAlso F.Visible AndAlso Answered.Add(F) Then F.BeginInvoke(New Action(Of Form)(AddressOf Handle), F)
+            If F.Modal AndAlso F.Visible AndAlso Answered.Add(F) Then
+                ' A dialog's default instance opens again later, and is answered again then.
+                AddHandler F.FormClosed, Sub() Answered.Remove(F)
+                F.BeginInvoke(New Action(Of Form)(AddressOf Handle), F)
+            End If
         Next
     End Sub
 
@@ -32,7 +36,13 @@ Friend Class Modal
             Messages.Add(CStr(Text.GetValue(F)).Trim())
             If Not Press(F, Reply) AndAlso Not Press(F, "Yes") Then Press(F, "OK")
         ElseIf Answer IsNot Nothing Then
-            Answer(F)
+            ' A failed answer closes its form, so the test goes on and reports the failure.
+            Try
+                Answer(F)
+            Catch Ex As Exception
+                If Failure Is Nothing Then Failure = Ex
+                F.Close()
+            End Try
         End If
     End Sub
 
@@ -55,6 +65,8 @@ Friend Class Modal
     ''' </summary>
     Public Shared Function Choose(ByVal Path As String) As Action(Of Form)
         Return Sub(F)
+                   ' Mono's file dialog deadlocks when it closes while it still lists the folder.
+                   Pump(500)
                    Dim Name = F.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(C) C.DropDownStyle <> ComboBoxStyle.DropDownList)
                    If Name IsNot Nothing Then Name.Text = Path
                    If Not Press(F, "Save") AndAlso Not Press(F, "Open") Then Press(F, "OK")
@@ -63,5 +75,6 @@ Friend Class Modal
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Clock.Dispose()
+        If Failure IsNot Nothing Then Throw New Exception("An answer to a modal form failed.", Failure)
     End Sub
 End Class

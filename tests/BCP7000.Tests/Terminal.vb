@@ -9,6 +9,23 @@ Friend Module Terminal
     Public ReadOnly State As String = If(Environment.GetEnvironmentVariable("STATE"), "/tmp/bcp7000-terminal")
     Public ReadOnly SilentPort As String = If(Environment.GetEnvironmentVariable("SILENT_PORT"), "/tmp/bcp7000-silent")
 
+    Private ReadOnly Files As String = NewFolder()
+
+    Private Function NewFolder() As String
+        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "bcp7000-tests")
+        If IO.Directory.Exists(Folder) Then IO.Directory.Delete(Folder, True)
+        IO.Directory.CreateDirectory(Folder)
+        Return Folder
+    End Function
+
+    ''' <summary>
+    ''' A new path in the tests' own folder, emptied when they start, so the file dialogs list only
+    ''' what the tests made.
+    ''' </summary>
+    Public Function Scratch(Optional ByVal Extension As String = ".tmp") As String
+        Return IO.Path.Combine(Files, Guid.NewGuid().ToString("N") & Extension)
+    End Function
+
     Public Sub Forget(ByVal Letter As String)
         IO.File.Delete(IO.Path.Combine(State, Letter & ".bin"))
     End Sub
@@ -47,7 +64,7 @@ Friend Module Terminal
     ''' A folder with six kernel files U1..U6 of 64 KiB; file j holds byte (i + j) Mod 251 at offset i.
     ''' </summary>
     Public Function KernelFolder() As String
-        Dim Folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "kernel-" & Guid.NewGuid().ToString("N"))
+        Dim Folder As String = Scratch("")
         IO.Directory.CreateDirectory(Folder)
         For J As Integer = 1 To 6
             IO.File.WriteAllBytes(IO.Path.Combine(Folder, "U" & J & ".pkb"), Enumerable.Range(0, &H10000).Select(Function(I) CByte((I + J) Mod 251)).ToArray())

@@ -34,3 +34,30 @@ Friend Module Ui
         Loop
     End Sub
 End Module
+
+''' <summary>
+''' The main window shown as the program starts it, for the tests that run its popup commands.
+''' Dispose disposes it and the dialogs' default instances, so each test opens them anew and no
+''' finalizer is left to dispose a form when the test domain unloads.
+''' </summary>
+Public MustInherit Class ProgramWindow
+    Implements IDisposable
+
+    Protected ReadOnly Main As New frmMain
+
+    Protected Sub New()
+        Main.Show()
+    End Sub
+
+    Protected Sub Command(ByVal Name As String)
+        Part(Of ToolStripMenuItem)(Main, Name).PerformClick()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim Forms As Object = Global.BCP7000.My.MyProject.Forms
+        For Each Instance In Forms.GetType().GetProperties().Where(Function(P) GetType(Form).IsAssignableFrom(P.PropertyType))
+            Instance.SetValue(Forms, Nothing)
+        Next
+        Main.Dispose()
+    End Sub
+End Class
