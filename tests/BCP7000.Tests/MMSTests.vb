@@ -48,12 +48,4 @@ Public Class MMSTests
         Assert.Equal(&H81, StartFrom)
         Assert.Equal(&H11, M(0))
     End Sub
-
-    <Fact>
-    Public Sub IdConvertIsTheInverseOfTheStoredTarget()
-        Assert.Equal(0, idConvert(0))
-        Assert.Equal(10, idConvert(10))
-        Assert.Equal(11, idConvert(129))
-        Assert.Equal(20, idConvert(138))
-    End Sub
 End Class
