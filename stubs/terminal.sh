@@ -14,8 +14,8 @@ version=${1:-KERNEL V1.00}
 data=${2:-$here/terminal/records.txt}
 
 mkdir -p "$here/bin"
-[ -f "$here/bin/ttyshim.so" ] || gcc -shared -fPIC -o "$here/bin/ttyshim.so" "$here/ttyshim.c" -ldl
-[ -f "$here/terminal/bin/Debug/net48/Terminal.exe" ] || dotnet build "$here/terminal/Terminal.vbproj" -v q -nologo >&2
+[ "$here/bin/ttyshim.so" -nt "$here/ttyshim.c" ] || gcc -shared -fPIC -o "$here/bin/ttyshim.so" "$here/ttyshim.c" -ldl
+dotnet build "$here/terminal/Terminal.vbproj" -v q -nologo >&2
 rm -rf "$state" && mkdir -p "$state"
 
 socat pty,raw,echo=0,link="$port" pty,raw,echo=0,link="$state/tty" &

@@ -6,7 +6,6 @@ set -u
 top=$(cd "$(dirname "$0")/.." && pwd)
 cd "$top"
 dotnet build tests/BCP7000.Tests/BCP7000.Tests.vbproj -nologo -v q || exit 1
-dotnet build stubs/terminal/Terminal.vbproj -nologo -v q || exit 1
 
 export PORT=/dev/ttyUSB9 STATE=/tmp/bcp7000-test-terminal SILENT_PORT=/tmp/bcp7000-test-silent
 export RECORDS=$top/stubs/terminal/records.txt
@@ -17,10 +16,12 @@ if [ -z "${DISPLAY:-}" ]; then
   for _ in $(seq 100); do [ -s /tmp/bcp7000-test-display ] && break; sleep 0.1; done
   export DISPLAY=:$(cat /tmp/bcp7000-test-display)
 fi
+rm -rf "$STATE"
 stubs/terminal.sh > /tmp/bcp7000-test-terminal.log 2>&1 & pids+=($!)
 socat pty,raw,echo=0,link=$SILENT_PORT pty,raw,echo=0,link=$SILENT_PORT.other & pids+=($!)
 trap 'kill "${pids[@]}" 2>/dev/null' EXIT
-for _ in $(seq 100); do [ -e "$STATE/tty" ] && [ -e "$SILENT_PORT" ] && break; sleep 0.1; done
+# stubs/terminal.sh builds the stand-in first.
+for _ in $(seq 600); do [ -e "$STATE/tty" ] && [ -e "$SILENT_PORT" ] && break; sleep 0.1; done
 sleep 1
 
 runner=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
