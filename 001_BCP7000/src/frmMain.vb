@@ -374,7 +374,7 @@ Public Class frmMain
         Else
             If SaveCurrentVal(mMyFile) Then
                 MsgBox("O.K. ", MsgBoxStyle.OkOnly, "Save")
-                WrFile = SaveFileDialog1.FileName
+                WrFile = mMyFile
             Else
                 MsgBox("Data not saved ! ", MsgBoxStyle.Critical, "Save")
             End If

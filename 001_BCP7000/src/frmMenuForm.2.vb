@@ -86,11 +86,12 @@ Partial Public Class frmMenuForm
         mFirst = False
         mFirstForm = False
         ' This runs after all controls are filled, so bMenu, bForm, the delimiters and N hold the
-        ' state as loaded, not any partly edited state.
+        ' state as loaded, not any partly edited state. The menus and forms are copied, as the
+        ' editor changes dMenu and dForm in place.
         Dim i As Integer
         For i = 0 To 9
-            bMenu(i) = dMenu(i)
-            bForm(i) = dForm(i)
+            bMenu(i) = CopyOf(dMenu(i))
+            bForm(i) = CopyOf(dForm(i))
         Next
         bStartFrom = StartFrom
         bDelimiter1 = Delimiter1

@@ -183,15 +183,12 @@ Partial Public Class frmMenuForm
     End Sub
 
     Private Sub btCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCancel.Click
+        ' mModified stays as it is, so a template that was open stays open. If SaveSetting returns
+        ' False the form stays open, and the next Cancel asks again.
         If mModified Then
-            ' The flag is cleared before the prompt. If SaveSetting returns False the form stays
-            ' open, and the next Cancel closes it without asking.
-            mModified = False
             If MsgBox("Do you want to save your setting ?(Y/N) ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                ' Yes keeps the edits, as OK does; the other paths put back the template as loaded.
                 If SaveSetting() Then
-                    ' RestoreVal runs on every path that closes the form, after a successful save
-                    ' as well.
-                    RestoreVal()
                     Me.Close()
                 End If
             Else

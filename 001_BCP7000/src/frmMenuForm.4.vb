@@ -166,13 +166,12 @@ Partial Public Class frmMenuForm
             M(12) = IIf(CheckBox50.Checked, M(12) Or CByte(&H80), M(12) And CByte(&H7F))
             M(12) = IIf(CheckBox49.Checked, M(12) And CByte(&HBF), M(12) Or CByte(&H40))
 
-            ' Bit &H2 of M(11) is cleared on both branches. Only bit &H8 of M(13) depends on
-            ' RadioButton21.
+            ' Bit &H8 of M(13) is set for either Enable; bit &H2 of M(11) only for RadioButton23.
             If RadioButton21.Checked Then
                 M(11) = M(11) And CByte(&HFD)
                 M(13) = M(13) And CByte(&HF7)
             Else
-                M(11) = M(11) And CByte(&HFD)
+                M(11) = IIf(RadioButton23.Checked, M(11) Or CByte(&H2), M(11) And CByte(&HFD))
                 M(13) = M(13) Or CByte(&H8)
             End If
             M(2) = IIf(CheckBox57.Checked, M(2) Or CByte(&H80), M(2) And CByte(&H7F))
@@ -290,7 +289,7 @@ Partial Public Class frmMenuForm
                 TextBox3.SelectionStart = 0
                 TextBox3.SelectionLength = TextBox3.TextLength
                 tbcAPTemplate.SelectedIndex = 2
-                BarcodeConfig.SelectedIndex = 15
+                BarcodeConfig.SelectedIndex = 14
                 TextBox3.Focus()
             Else
                 If RadioButton4.Checked Then
@@ -318,7 +317,7 @@ Partial Public Class frmMenuForm
                 If TextBox6.TextLength <> 4 Then
                     MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                     tbcAPTemplate.SelectedIndex = 2
-                    BarcodeConfig.SelectedIndex = 16
+                    BarcodeConfig.SelectedIndex = 15
                     TextBox6.SelectionStart = 0
                     TextBox6.SelectionLength = TextBox6.TextLength
                     TextBox6.Focus()
@@ -326,7 +325,7 @@ Partial Public Class frmMenuForm
                 ElseIf TextBox5.TextLength <> 6 Then
                     MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                     tbcAPTemplate.SelectedIndex = 2
-                    BarcodeConfig.SelectedIndex = 16
+                    BarcodeConfig.SelectedIndex = 15
                     TextBox5.SelectionStart = 0
                     TextBox5.SelectionLength = TextBox5.TextLength
                     TextBox5.Focus()
@@ -353,7 +352,7 @@ Partial Public Class frmMenuForm
                     If TextBox8.TextLength <> 4 Then
                         MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                         tbcAPTemplate.SelectedIndex = 2
-                        BarcodeConfig.SelectedIndex = 17
+                        BarcodeConfig.SelectedIndex = 16
                         TextBox8.SelectionStart = 0
                         TextBox8.SelectionLength = TextBox8.TextLength
                         TextBox8.Focus()
@@ -361,7 +360,7 @@ Partial Public Class frmMenuForm
                     ElseIf TextBox7.TextLength <> 6 Then
                         MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                         tbcAPTemplate.SelectedIndex = 2
-                        BarcodeConfig.SelectedIndex = 17
+                        BarcodeConfig.SelectedIndex = 16
                         TextBox7.SelectionStart = 0
                         TextBox7.SelectionLength = TextBox7.TextLength
                         TextBox7.Focus()

@@ -134,13 +134,14 @@ Partial Public Class frmMenuForm
     ''' <summary>
     ''' MyTab still holds the tab being left, so its page is saved before MyTab is updated. Swapping
     ''' these steps would save the newly shown tab instead. Tab 0 is the form page, tab 1 is the
-    ''' menu page, and any other tab saves nothing.
+    ''' menu page, and any other tab saves nothing. While Load fills the controls (mFirstForm and
+    ''' mFirst raised) nothing is saved either.
     ''' </summary>
     Private Sub tbcAPTemplate_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbcAPTemplate.SelectedIndexChanged
-        If MyTab = 0 Then
+        If MyTab = 0 And Not mFirstForm Then
             SaveCurrentForm()
         End If
-        If MyTab = 1 Then
+        If MyTab = 1 And Not mFirst Then
             SaveCurrentMenu()
         End If
         MyTab = tbcAPTemplate.SelectedIndex

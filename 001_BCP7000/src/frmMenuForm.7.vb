@@ -27,9 +27,9 @@ Partial Public Class frmMenuForm
         CheckBox29.Checked = IIf(M(6) And 2, True, False)
         CheckBox28.Checked = IIf(M(30) And 4, True, False)
         CheckBox32.Checked = IIf(M(3) And 4, True, False)
-        CheckBox31.Checked = IIf(M(30) And 8, False, True)
+        CheckBox31.Checked = IIf(M(28) And 8, False, True)
         CheckBox34.Checked = IIf(M(3) And 16, True, False)
-        CheckBox33.Checked = IIf(M(28) And 1, True, False)
+        CheckBox33.Checked = IIf(M(28) And 2, True, False)
         ' A value of &H30 matches no case and leaves the group's current selection unchanged.
         Select Case (M(6) And &H30)
             Case &H0 : RadioButton11.Checked = True
@@ -54,8 +54,9 @@ Partial Public Class frmMenuForm
         CheckBox24.Checked = IIf(M(2) And &H2, True, False)
         CheckBox23.Checked = IIf(M(7) And 2, True, False)
         CheckBox22.Checked = IIf(M(7) And 1, True, False)
-        ' Setting this False does not check another button in the group.
+        ' Setting a button False does not check another button in the group, so both are set.
         RadioButton1.Checked = IIf((M(7) And 4) = 0, True, False)
+        RadioButton2.Checked = IIf((M(7) And 4) = 0, False, True)
         ' Each byte is padded to two hex digits. For example, M(16)=&HA and M(17)=&H3F give
         ' "0A3F".
         TextBox1.Text = IIf(M(16) < 16, "0", "") & Hex(M(16)) & IIf(M(17) < 16, "0", "") & Hex(M(17))
@@ -150,6 +151,7 @@ Partial Public Class frmMenuForm
         CheckBox77.Checked = IIf(M(4) And &H4, True, False) 'RS-232C
 
         RadioButton4.Checked = IIf(M(7) And &H20, False, True)
+        RadioButton3.Checked = IIf(M(7) And &H20, True, False)
         TextBox4.Text = IIf(M(19) < 16, "0", "") & Hex(M(19)) & IIf(M(20) < 16, "0", "") & Hex(M(20))
         TextBox3.Text = IIf(M(19) < 16, "0", "") & Hex(M(19)) & IIf(M(20) < 16, "0", "") & Hex(M(20)) & IIf(M(21) < 16, "0", "") & Hex(M(21))
 
@@ -157,8 +159,9 @@ Partial Public Class frmMenuForm
         CheckBox82.Checked = IIf(M(7) And &H80, True, False)
         CheckBox81.Checked = IIf(M(7) And &H40, True, False)
         ' RadioButton6_Click handles Click, which a programmatic Checked change does not raise.
-        ' This line therefore leaves TextBox6, TextBox5 and their buttons as they were.
+        ' These lines therefore leave TextBox6, TextBox5 and their buttons as they were.
         RadioButton6.Checked = IIf(M(8) And &H1, False, True)
+        RadioButton5.Checked = IIf(M(8) And &H1, True, False)
         TextBox6.Text = IIf(M(22) < 16, "0", "") & Hex(M(22)) & IIf(M(23) < 16, "0", "") & Hex(M(23))
         TextBox5.Text = IIf(M(22) < 16, "0", "") & Hex(M(22)) & IIf(M(23) < 16, "0", "") & Hex(M(23)) & IIf(M(24) < 16, "0", "") & Hex(M(24))
 
@@ -167,6 +170,7 @@ Partial Public Class frmMenuForm
         CheckBox84.Checked = IIf(M(8) And &H2, True, False) 'Philips
 
         RadioButton8.Checked = IIf(M(8) And &H8, False, True)
+        RadioButton7.Checked = IIf(M(8) And &H8, True, False)
         TextBox8.Text = IIf(M(25) < 16, "0", "") & Hex(M(25)) & IIf(M(26) < 16, "0", "") & Hex(M(26))
         TextBox7.Text = IIf(M(25) < 16, "0", "") & Hex(M(25)) & IIf(M(26) < 16, "0", "") & Hex(M(26)) & IIf(M(27) < 16, "0", "") & Hex(M(27))
 
@@ -223,6 +227,28 @@ Partial Public Class frmMenuForm
 
         Button40.Image = ImageList1.Images(0)
         Button39.Image = ImageList1.Images(1)
+    End Sub
+
+    Private Sub RadioButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.Click
+        TextBox1.Enabled = True
+        Button37.Enabled = True
+
+        TextBox2.Enabled = False
+        Button38.Enabled = False
+
+        Button37.Image = ImageList1.Images(1)
+        Button38.Image = ImageList1.Images(0)
+    End Sub
+
+    Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.Click
+        TextBox1.Enabled = False
+        Button37.Enabled = False
+
+        TextBox2.Enabled = True
+        Button38.Enabled = True
+
+        Button37.Image = ImageList1.Images(0)
+        Button38.Image = ImageList1.Images(1)
     End Sub
 
     Private Sub RadioButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.Click
@@ -324,6 +350,18 @@ Partial Public Class frmMenuForm
         End If
     End Sub
 
+
+    Private Sub CheckBox24_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox24.CheckedChanged
+        If CheckBox24.Checked Then
+            CheckBox23.Enabled = True
+            CheckBox22.Enabled = True
+            GroupBox8.Enabled = True
+        Else
+            CheckBox23.Enabled = False
+            CheckBox22.Enabled = False
+            GroupBox8.Enabled = False
+        End If
+    End Sub
 
     Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox76.CheckedChanged
         If CheckBox76.Checked Then

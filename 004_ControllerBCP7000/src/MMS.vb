@@ -204,4 +204,15 @@ Public Module MMS
     Public Function idConvert(ByVal mID As Integer) As Integer
         Return IIf(mID > 128, mID - 118, mID)
     End Function
+
+    ''' <summary>
+    ''' A copy of a menu or form record whose arrays are copies too, so that the backups Cancel puts
+    ''' back do not change with the record being edited.
+    ''' </summary>
+    Public Function CopyOf(Of T As {Class, New})(ByVal Record As T) As T
+        CopyOf = New T
+        For Each Field As Reflection.FieldInfo In GetType(T).GetFields()
+            Field.SetValue(CopyOf, If(Field.FieldType.IsArray, CType(Field.GetValue(Record), Array).Clone(), Field.GetValue(Record)))
+        Next
+    End Function
 End Module

@@ -66,6 +66,45 @@ Public Class EditorTests
     End Sub
 
     ''' <summary>
+    ''' The editor opened again shows the template it opens, not the page it was closed on.
+    ''' </summary>
+    <Fact>
+    Public Sub NewAfterAnEditShowsTheDefaultTemplate()
+        Dim Shown As New List(Of String)
+        mModified = False
+        Using New Modal(Sub(F)
+                            Shown.Add(Part(Of TextBox)(F, "tbCaption").Text)
+                            Part(Of TabControl)(F, "tbcAPTemplate").SelectedIndex = 1
+                            Part(Of TextBox)(F, "tbCaption").Text = "STOCK COUNT"
+                            Modal.Press(F, "OK")
+                        End Sub, "No")
+            Command("newToolStripMenuItem")
+            Command("newToolStripMenuItem")
+        End Using
+        Assert.Equal({"", ""}, Shown)
+    End Sub
+
+    ''' <summary>
+    ''' Save writes to the file of the last good save, also after a Save As that failed.
+    ''' </summary>
+    <Fact>
+    Public Sub SaveKeepsItsFileAfterAFailedSaveAs()
+        Dim File As String = Scratch(".bcp")
+        Dim Names As New Queue(Of String)({File, IO.Path.Combine(Scratch(""), "missing.bcp")})
+        Assert.True(SetDefaultVal())
+        WrFile = ""
+        Using Boxes As New Modal(Sub(F) Modal.Choose(Names.Dequeue())(F))
+            Command("saveAsToolStripMenuItem")
+            Command("saveAsToolStripMenuItem")
+            Command("saveToolStripMenuItem")
+            IO.File.Delete(File)
+            Command("saveToolStripMenuItem")
+            Assert.Equal({"O.K.", "Data not saved !", "O.K.", "O.K."}, Boxes.Messages)
+        End Using
+        Assert.True(IO.File.Exists(File))
+    End Sub
+
+    ''' <summary>
     ''' Save As writes a .bcp, Open reads it back into the editor, and Save writes to the same file.
     ''' </summary>
     <Fact>
@@ -100,8 +139,9 @@ Public Class EditorTests
     End Sub
 
     ''' <summary>
-    ''' Edit needs an open template. A failed OK has already set the start form and some option
-    ''' bits; Cancel puts them back.
+    ''' Edit needs an open template. A failed OK has already set the start form, some option bits
+    ''' and the menu and form; Cancel's No puts them back and the template stays open; Yes keeps
+    ''' the edits.
     ''' </summary>
     <Fact>
     Public Sub EditReopensTheTemplateAndCancelPutsItBack()
@@ -110,6 +150,8 @@ Public Class EditorTests
         Block = M.ToArray()
         mModified = False
         Using Boxes As New Modal(Sub(F)
+                                     Part(Of TextBox)(F, "tbCaption").Text = "Dropped"
+                                     Part(Of TextBox)(F, "Prompt1").Text = "Dropped"
                                      Part(Of ComboBox)(F, "cbStartFrom").Text = "Menu1"
                                      Part(Of CheckBox)(F, "CheckBox20").Checked = Not Part(Of CheckBox)(F, "CheckBox20").Checked
                                      Part(Of TextBox)(F, "TextBox1").Text = "123"
@@ -123,12 +165,20 @@ Public Class EditorTests
         End Using
         Assert.Equal(&H81, StartFrom)
         Assert.Equal(Block, M)
+        Assert.Equal({"", ""}, {dMenu(0).Caption, dForm(0).Prompt(0)})
+        Using New Modal(Sub(F)
+                            Part(Of ComboBox)(F, "cbStartFrom").Text = "Menu1"
+                            Modal.Press(F, "Cancel")
+                        End Sub)
+            Command("editToolStripMenuItem")
+        End Using
+        Assert.Equal(1, StartFrom)
     End Sub
 
     ''' <summary>
     ''' Checkbox, byte of M, bit, and 1 where a checked box clears the bit.
     ''' </summary>
-    Private Shared ReadOnly Options(,) As Integer = {{15, 5, &H80, 0}, {16, 5, &H40, 0}, {17, 5, &H4, 0}, {18, 5, &H8, 0}, {19, 5, &H2, 0}, {20, 5, &H1, 0}, {21, 2, &H1, 0}, {22, 7, &H1, 0}, {23, 7, &H2, 0}, {24, 2, &H2, 0}, {25, 11, &H1, 0}, {26, 30, &H10, 1}, {27, 3, &H2, 0}, {28, 30, &H4, 0}, {29, 6, &H2, 0}, {30, 3, &H8, 0}, {32, 3, &H4, 0}, {34, 3, &H10, 0}, {36, 2, &H10, 0}, {38, 12, &H4, 0}, {39, 12, &H1, 1}, {40, 30, &H2, 1}, {42, 12, &H2, 1}, {44, 12, &H10, 1}, {45, 12, &H20, 0}, {47, 12, &H8, 0}, {49, 12, &H40, 1}, {50, 12, &H80, 0}, {52, 2, &H40, 0}, {53, 13, &H1, 1}, {54, 13, &H2, 0}, {56, 13, &H4, 0}, {57, 2, &H80, 0}, {74, 32, &H20, 0}, {75, 32, &H40, 0}, {76, 32, &H80, 0}, {77, 4, &H4, 0}, {78, 7, &H8, 0}, {79, 7, &H10, 0}, {80, 2, &H4, 0}, {81, 7, &H40, 0}, {82, 7, &H80, 0}, {83, 2, &H8, 0}, {84, 8, &H2, 0}, {85, 8, &H4, 0}, {86, 3, &H20, 0}, {87, 32, &H1, 0}}
+    Private Shared ReadOnly Options(,) As Integer = {{15, 5, &H80, 0}, {16, 5, &H40, 0}, {17, 5, &H4, 0}, {18, 5, &H8, 0}, {19, 5, &H2, 0}, {20, 5, &H1, 0}, {21, 2, &H1, 0}, {22, 7, &H1, 0}, {23, 7, &H2, 0}, {24, 2, &H2, 0}, {25, 11, &H1, 0}, {26, 30, &H10, 1}, {27, 3, &H2, 0}, {28, 30, &H4, 0}, {29, 6, &H2, 0}, {30, 3, &H8, 0}, {31, 28, &H8, 1}, {32, 3, &H4, 0}, {33, 28, &H2, 0}, {34, 3, &H10, 0}, {36, 2, &H10, 0}, {38, 12, &H4, 0}, {39, 12, &H1, 1}, {40, 30, &H2, 1}, {42, 12, &H2, 1}, {44, 12, &H10, 1}, {45, 12, &H20, 0}, {47, 12, &H8, 0}, {49, 12, &H40, 1}, {50, 12, &H80, 0}, {52, 2, &H40, 0}, {53, 13, &H1, 1}, {54, 13, &H2, 0}, {56, 13, &H4, 0}, {57, 2, &H80, 0}, {74, 32, &H20, 0}, {75, 32, &H40, 0}, {76, 32, &H80, 0}, {77, 4, &H4, 0}, {78, 7, &H8, 0}, {79, 7, &H10, 0}, {80, 2, &H4, 0}, {81, 7, &H40, 0}, {82, 7, &H80, 0}, {83, 2, &H8, 0}, {84, 8, &H2, 0}, {85, 8, &H4, 0}, {86, 3, &H20, 0}, {87, 32, &H1, 0}}
 
     ''' <summary>
     ''' OK without a change keeps Default.mag's block; each option turned over flips its bit, and the
@@ -169,6 +219,28 @@ Public Class EditorTests
     End Sub
 
     ''' <summary>
+    ''' EAN-8's Enable 1 and the user-defined code lengths come back selected, and OK keeps them.
+    ''' </summary>
+    <Fact>
+    Public Sub StoredRadioChoicesComeBackAndStay()
+        Dim Shown As New List(Of Boolean)
+        Assert.True(SetDefaultVal())
+        M(11) = M(11) Or 2 : M(13) = M(13) Or 8 : M(7) = M(7) Or &H24 : M(8) = M(8) Or 9
+        Dim Block() As Byte = M.ToArray()
+        mModified = True
+        Using New Modal(Sub(F)
+                            For Each Radio In {23, 2, 3, 5, 7}
+                                Shown.Add(Part(Of RadioButton)(F, "RadioButton" & Radio).Checked)
+                            Next
+                            Modal.Press(F, "OK")
+                        End Sub)
+            Command("editToolStripMenuItem")
+        End Using
+        Assert.Equal({True, True, True, True, True}, Shown)
+        Assert.Equal(Block, M)
+    End Sub
+
+    ''' <summary>
     ''' Each Enable box enables the options of its page; each pair of radio buttons enables its code
     ''' box and keypad; the keypad fills a code; code IDs may not repeat; the codes must have four
     ''' and six characters.
@@ -187,14 +259,14 @@ Public Class EditorTests
                                          Part(Of Button)(F, "BTEnter").PerformClick()
                                          Return
                                      End If
-                                     For Each Page In {"76 75 74 87", "80 79 78 77", "83 82 81", "86 85 84"}
+                                     For Each Page In {"24 23 22", "76 75 74 87", "80 79 78 77", "83 82 81", "86 85 84"}
                                          Dim Names() As String = Page.Split(" "c)
                                          For Each Ticked As Boolean In {False, True}
                                              Part(Of CheckBox)(F, "CheckBox" & Names(0)).Checked = Ticked
                                              Enabled.Add(String.Join("", Names.Skip(1).Select(Function(B) IIf(Part(Of CheckBox)(F, "CheckBox" & B).Enabled, "1", "0"))))
                                          Next
                                      Next
-                                     For Each Pair In {"3 4 39 40", "7 8 60 61"}
+                                     For Each Pair In {"1 2 37 38", "3 4 39 40", "7 8 60 61"}
                                          Dim N() As String = Pair.Split(" "c)
                                          For Each Radio In {N(0), N(1)}
                                              Raise(Part(Of RadioButton)(F, "RadioButton" & Radio), "OnClick", EventArgs.Empty)
@@ -209,13 +281,14 @@ Public Class EditorTests
                                      Enabled.Add(Part(Of TextBox)(F, "TextBox9").Text & "|" & Part(Of TextBox)(F, "TextBox10").Text)
                                      Part(Of TextBox)(F, "TextBox5").Text = "12345"
                                      Modal.Press(F, "OK")
+                                     Enabled.Add(Part(Of TabControl)(F, "BarcodeConfig").SelectedTab.Name)
                                      Part(Of TextBox)(F, "TextBox5").Text = "123456"
                                      Modal.Press(F, "OK")
                                  End Sub)
             Command("editToolStripMenuItem")
             Assert.Equal({"Code ID may not duplicate !!", "User define length must six characters.", "OK"}, Boxes.Messages)
         End Using
-        Assert.Equal({"000", "111", "000", "111", "00", "11", "00", "11", "10", "01", "10", "01", "4|"}, Enabled)
+        Assert.Equal({"00", "11", "000", "111", "000", "111", "00", "11", "00", "11", "10", "01", "10", "01", "10", "01", "4|", "tbMatrix2of5"}, Enabled)
         Assert.Equal(New Byte() {&H12, &HAB, 0}, M.Skip(19).Take(3).ToArray())
         Assert.Equal(4, M(67))
         Assert.Equal(0, M(64))
