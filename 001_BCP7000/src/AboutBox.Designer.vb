@@ -21,7 +21,6 @@ Partial Class AboutBox
     Private Sub InitializeComponent()
         Me.LabelProductName = New System.Windows.Forms.Label
         Me.LabelVersion = New System.Windows.Forms.Label
-        Me.LabelCopyright = New System.Windows.Forms.Label
         Me.OKButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
@@ -39,17 +38,10 @@ Partial Class AboutBox
         Me.LabelVersion.Size = New System.Drawing.Size(290, 22)
         Me.LabelVersion.TabIndex = 2
         '
-        'LabelCopyright
-        '
-        Me.LabelCopyright.Location = New System.Drawing.Point(12, 68)
-        Me.LabelCopyright.Name = "LabelCopyright"
-        Me.LabelCopyright.Size = New System.Drawing.Size(290, 22)
-        Me.LabelCopyright.TabIndex = 3
-        '
         'OKButton
         '
         Me.OKButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.OKButton.Location = New System.Drawing.Point(200, 100)
+        Me.OKButton.Location = New System.Drawing.Point(200, 72)
         Me.OKButton.Name = "OKButton"
         Me.OKButton.Size = New System.Drawing.Size(102, 30)
         Me.OKButton.TabIndex = 0
@@ -61,9 +53,8 @@ Partial Class AboutBox
         Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 19.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.CancelButton = Me.OKButton
-        Me.ClientSize = New System.Drawing.Size(314, 165)
+        Me.ClientSize = New System.Drawing.Size(314, 137)
         Me.Controls.Add(Me.OKButton)
-        Me.Controls.Add(Me.LabelCopyright)
         Me.Controls.Add(Me.LabelVersion)
         Me.Controls.Add(Me.LabelProductName)
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -80,6 +71,5 @@ Partial Class AboutBox
     End Sub
     Friend WithEvents LabelProductName As System.Windows.Forms.Label
     Friend WithEvents LabelVersion As System.Windows.Forms.Label
-    Friend WithEvents LabelCopyright As System.Windows.Forms.Label
     Friend WithEvents OKButton As System.Windows.Forms.Button
 End Class

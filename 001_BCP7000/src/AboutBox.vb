@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's name, version and copyright, from its assembly.
+''' The program's name and version, from its assembly.
 ''' </summary>
 Public NotInheritable Class AboutBox
 
@@ -7,7 +7,6 @@ Public NotInheritable Class AboutBox
         Me.Text = "About " & My.Application.Info.Title
         LabelProductName.Text = My.Application.Info.ProductName
         LabelVersion.Text = "Version " & My.Application.Info.Version.ToString
-        LabelCopyright.Text = My.Application.Info.Copyright
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click

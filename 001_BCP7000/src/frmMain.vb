@@ -32,10 +32,14 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Highlights item ID by swapping to Lime on DarkGreen. It resets only the two wrap-around
-    ''' neighbours (6 and 2 for ID 1), so the previous highlight must be one of them.
+    ''' Highlights item ID by swapping to Lime on DarkGreen, after every line is reset, so only
+    ''' the chosen line stays lit however it was chosen.
     ''' </summary>
     Private Sub ShowMenuItem(ByVal ID As Integer)
+        For Each Line As Label In {Label1, Label2, Label3, Label4, Label5, Label6}
+            Line.ForeColor = Color.DarkGreen
+            Line.BackColor = Color.Lime
+        Next
         Select Case ID
             Case 1
                 Label1.ForeColor = Color.Lime

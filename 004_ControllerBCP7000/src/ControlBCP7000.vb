@@ -1211,12 +1211,13 @@ Public Function UserList(ByVal mPass As String) As String
             Next
 
             J = 0
-            ' Up to four attempts, and an empty answer also ends the loop. The first matching
-            ' index wins. L = 0 opens the user dialog; any other L asks for a new ID and skips the
-            ' dialog.
+            ' Up to four attempts, and an empty answer ends them before it can match an empty
+            ' slot. The first matching index wins. L = 0 opens the user dialog; any other L asks
+            ' for a new ID and skips the dialog.
             Do
                 J += 1
                 X = InputBox("Your User ID : ", "Login")
+                If X = "" Then Exit Do
                 For I = 0 To 63
                     If X = Us(I) And L(I) = 0 Then
                         GoTo UserScreen

@@ -118,7 +118,7 @@ Public Class ControlBCP7000Tests
     ''' <summary>
     ''' An Admin's login (or an empty table) opens the user list, and the list filled there goes
     ''' back inverted, 16 bytes a user: the ID padded with zeros, then 0 for Admin or 1 for User. A
-    ''' User's login may only change its ID, and four unknown IDs are refused.
+    ''' User's login may only change its ID, and four unknown IDs or an empty one are refused.
     ''' </summary>
     <Fact>
     Public Sub UserListEditsTheTerminalsUserTable()
@@ -145,6 +145,11 @@ Public Class ControlBCP7000Tests
         Using New Modal(UserTable("999"))
             Assert.Equal("Invalid ID", Ctrl.UserList(""))
         End Using
+        Forget("h")
+        Using New Modal(UserTable(""))
+            Assert.Equal("Invalid ID", Ctrl.UserList(""))
+        End Using
+        Assert.False(IO.File.Exists(IO.Path.Combine(State, "h.bin")))
     End Sub
 
     <Fact>
@@ -155,6 +160,9 @@ Public Class ControlBCP7000Tests
             Assert.Equal("Communications failed to establish.", Boxes.Messages.Single().Split(ChrW(13))(0).Trim())
         End Using
         Assert.Equal("Invalid Password", Ctrl.KernelVersion("12345678901"))
+        ' The refusal that KernelVersion leaves unread is gone when the port opens again.
+        Assert.Equal("Communications Error", Ctrl.KernelVersion("secret"))
+        Assert.Equal("KERNEL V1.00", Ctrl.KernelVersion(""))
         Assert.False(Ctrl.DownloadRTC("12345678901", Now))
         Assert.False(IO.File.Exists(IO.Path.Combine(State, "B.bin")))
     End Sub

@@ -44,6 +44,8 @@ Public Class MainWindowTests
         Raise(Main.Label3, "OnClick", EventArgs.Empty)
         Assert.Equal(3, MenuID)
         Assert.Equal(Color.Lime, Main.Label3.ForeColor)
+        ' Only the chosen line stays lit, also after a jump over its neighbours.
+        Assert.Equal({Main.Label3}, {Main.Label1, Main.Label2, Main.Label3, Main.Label4, Main.Label5, Main.Label6}.Where(Function(L) L.BackColor = Color.DarkGreen))
     End Sub
 
     <Fact>
