@@ -618,18 +618,18 @@ Partial Class frmMenuForm
         'tbcAPTemplate
         '
         Me.tbcAPTemplate.Appearance = System.Windows.Forms.TabAppearance.Buttons
+        Me.tbcAPTemplate.ItemSize = New System.Drawing.Size(172, 25)
+        Me.tbcAPTemplate.Size = New System.Drawing.Size(935, 462)
         Me.tbcAPTemplate.Controls.Add(Me.tabForm)
         Me.tbcAPTemplate.Controls.Add(Me.tabMenu)
         Me.tbcAPTemplate.Controls.Add(Me.tabBarcode)
         Me.tbcAPTemplate.Controls.Add(Me.tabStartup)
         Me.tbcAPTemplate.Cursor = System.Windows.Forms.Cursors.Arrow
         Me.tbcAPTemplate.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbcAPTemplate.ItemSize = New System.Drawing.Size(172, 25)
         Me.tbcAPTemplate.Location = New System.Drawing.Point(16, 15)
         Me.tbcAPTemplate.Margin = New System.Windows.Forms.Padding(4)
         Me.tbcAPTemplate.Name = "tbcAPTemplate"
         Me.tbcAPTemplate.SelectedIndex = 0
-        Me.tbcAPTemplate.Size = New System.Drawing.Size(935, 462)
         Me.tbcAPTemplate.SizeMode = System.Windows.Forms.TabSizeMode.Fixed
         Me.tbcAPTemplate.TabIndex = 3
         '

@@ -165,6 +165,7 @@ Partial Class sfrmBrowse
         Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 19.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.DarkKhaki
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(314, 280)
         Me.ControlBox = False
         Me.Controls.Add(Me.ckbView)
@@ -182,7 +183,6 @@ Partial Class sfrmBrowse
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbbCOMPorts)
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Name = "sfrmBrowse"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False

@@ -130,6 +130,7 @@ Partial Class sfrmDelimiter
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.IndianRed
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ClientSize = New System.Drawing.Size(469, 248)
         Me.ControlBox = False
         Me.Controls.Add(Me.Button1)
@@ -141,7 +142,6 @@ Partial Class sfrmDelimiter
         Me.Controls.Add(Me.Label41)
         Me.Controls.Add(Me.cbDelimiter)
         Me.Controls.Add(Me.Label40)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.Name = "sfrmDelimiter"
         Me.ShowIcon = False

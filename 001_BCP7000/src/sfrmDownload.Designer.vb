@@ -145,6 +145,7 @@ Partial Class sfrmDownload
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.DarkSalmon
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(338, 195)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
@@ -158,7 +159,6 @@ Partial Class sfrmDownload
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbbCOMPorts)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = "sfrmDownload"
         Me.ShowIcon = False

@@ -194,6 +194,7 @@ Partial Class sfrmPassword
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.SandyBrown
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ClientSize = New System.Drawing.Size(325, 276)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
@@ -211,7 +212,6 @@ Partial Class sfrmPassword
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbbCOMPorts)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False

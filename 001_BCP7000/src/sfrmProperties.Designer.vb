@@ -294,6 +294,7 @@ Partial Class sfrmProperties
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.OliveDrab
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(553, 258)
         Me.ControlBox = False
         Me.Controls.Add(Me.button2)
@@ -303,7 +304,6 @@ Partial Class sfrmProperties
         Me.Controls.Add(Me.label2)
         Me.Controls.Add(Me.label1)
         Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.Name = "sfrmProperties"
         Me.ShowIcon = False

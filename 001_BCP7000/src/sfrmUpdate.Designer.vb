@@ -141,6 +141,7 @@ Partial Class sfrmUpdate
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.BackColor = System.Drawing.Color.SeaGreen
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(314, 242)
         Me.ControlBox = False
         Me.Controls.Add(Me.ComboBox1)
@@ -153,7 +154,6 @@ Partial Class sfrmUpdate
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbbCOMPorts)
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Margin = New System.Windows.Forms.Padding(4)
         Me.Name = "sfrmUpdate"
         Me.ShowIcon = False

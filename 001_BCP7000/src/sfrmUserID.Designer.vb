@@ -115,6 +115,7 @@ Partial Class sfrmUserID
         Me.AutoScaleDimensions = New System.Drawing.SizeF(10.0!, 19.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.CadetBlue
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.ClientSize = New System.Drawing.Size(314, 230)
         Me.ControlBox = False
         Me.Controls.Add(Me.lbResult)
@@ -127,7 +128,6 @@ Partial Class sfrmUserID
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.cbbCOMPorts)
         Me.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.Name = "sfrmUserID"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
