@@ -44,45 +44,21 @@ Public Class frmMain
             Case 1
                 Label1.ForeColor = Color.Lime
                 Label1.BackColor = Color.DarkGreen
-                Label2.ForeColor = Color.DarkGreen
-                Label2.BackColor = Color.Lime
-                Label6.ForeColor = Color.DarkGreen
-                Label6.BackColor = Color.Lime
             Case 2
                 Label2.ForeColor = Color.Lime
                 Label2.BackColor = Color.DarkGreen
-                Label1.ForeColor = Color.DarkGreen
-                Label1.BackColor = Color.Lime
-                Label3.ForeColor = Color.DarkGreen
-                Label3.BackColor = Color.Lime
             Case 3
                 Label3.ForeColor = Color.Lime
                 Label3.BackColor = Color.DarkGreen
-                Label2.ForeColor = Color.DarkGreen
-                Label2.BackColor = Color.Lime
-                Label4.ForeColor = Color.DarkGreen
-                Label4.BackColor = Color.Lime
             Case 4
                 Label4.ForeColor = Color.Lime
                 Label4.BackColor = Color.DarkGreen
-                Label3.ForeColor = Color.DarkGreen
-                Label3.BackColor = Color.Lime
-                Label5.ForeColor = Color.DarkGreen
-                Label5.BackColor = Color.Lime
             Case 5
                 Label5.ForeColor = Color.Lime
                 Label5.BackColor = Color.DarkGreen
-                Label4.ForeColor = Color.DarkGreen
-                Label4.BackColor = Color.Lime
-                Label6.ForeColor = Color.DarkGreen
-                Label6.BackColor = Color.Lime
             Case 6
                 Label6.ForeColor = Color.Lime
                 Label6.BackColor = Color.DarkGreen
-                Label1.ForeColor = Color.DarkGreen
-                Label1.BackColor = Color.Lime
-                Label5.ForeColor = Color.DarkGreen
-                Label5.BackColor = Color.Lime
         End Select
         ' Lets the label colours repaint before the mouse handler returns.
         My.Application.DoEvents()

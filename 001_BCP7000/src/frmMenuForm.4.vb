@@ -288,8 +288,6 @@ Partial Public Class frmMenuForm
                 BarcodeConfig.SelectedIndex = 14
                 TextBox3.SelectionStart = 0
                 TextBox3.SelectionLength = TextBox3.TextLength
-                tbcAPTemplate.SelectedIndex = 2
-                BarcodeConfig.SelectedIndex = 14
                 TextBox3.Focus()
             Else
                 If RadioButton4.Checked Then
