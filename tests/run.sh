@@ -8,7 +8,9 @@ cd "$top"
 dotnet build tests/BCP7000.Tests/BCP7000.Tests.vbproj -nologo -v q || exit 1
 
 export PORT=/dev/ttyUSB9 STATE=/tmp/bcp7000-test-terminal SILENT_PORT=/tmp/bcp7000-test-silent
-export RECORDS=$top/stubs/terminal/records.txt
+# The stand-in sends a copy of its records, which a test may replace.
+export RECORDS=/tmp/bcp7000-test-records.txt
+cp stubs/terminal/records.txt "$RECORDS"
 pids=()
 if [ -z "${DISPLAY:-}" ]; then
   # Xvfb picks a free display and writes its number once it is ready.
@@ -17,7 +19,7 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:$(cat /tmp/bcp7000-test-display)
 fi
 rm -rf "$STATE"
-stubs/terminal.sh > /tmp/bcp7000-test-terminal.log 2>&1 & pids+=($!)
+stubs/terminal.sh "KERNEL V1.00" "$RECORDS" > /tmp/bcp7000-test-terminal.log 2>&1 & pids+=($!)
 socat pty,raw,echo=0,link=$SILENT_PORT pty,raw,echo=0,link=$SILENT_PORT.other & pids+=($!)
 trap 'kill "${pids[@]}" 2>/dev/null' EXIT
 # stubs/terminal.sh builds the stand-in first.

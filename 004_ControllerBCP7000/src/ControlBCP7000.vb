@@ -1018,9 +1018,9 @@ Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
                 Return False
             End If
             ' Each pair of characters forms one byte as digit * &H10 + digit, each digit taken as
-            ' its code minus "0". The three bytes are weighted &H1000, &H100 and 1. Example:
+            ' its code minus "0". The three bytes are weighted &H10000, &H100 and 1. Example:
             ' "001234" gives 0 + &H12 * &H100 + &H34 = 4660.
-            Land = ((Asc(Val.Substring(0, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(1, 1)) - Asc("0"))) * &H1000
+            Land = ((Asc(Val.Substring(0, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(1, 1)) - Asc("0"))) * &H10000
             Land += ((Asc(Val.Substring(2, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(3, 1)) - Asc("0"))) * &H100
             Land += ((Asc(Val.Substring(4, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(5, 1)) - Asc("0")))
 

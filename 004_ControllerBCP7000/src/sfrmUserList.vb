@@ -5,6 +5,7 @@ Public Class sfrmUserList
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim ii As Integer
+        Dim row As Integer
         Dim flag As Boolean
 
         flag = False
@@ -18,16 +19,22 @@ Public Class sfrmUserList
         End If
 
         DialogResult = DialogResult.OK
-        ' All 64 slots are written, and grid rows past 64 are not stored.
+        ' All 64 slots are written, and users past the 64th are not stored. Rows with an empty ID are
+        ' skipped, so no gap ends the list before its last user.
+        row = 0
         For ii = 0 To 63
-            If ii >= DataGridView1.Rows.Count Then
+            Do While row < DataGridView1.Rows.Count AndAlso DataGridView1.Rows(row).Cells(0).Value = ""
+                row += 1
+            Loop
+            If row >= DataGridView1.Rows.Count Then
                 Us(ii) = ""
                 L(ii) = 0
             Else
-                Us(ii) = DataGridView1.Rows(ii).Cells(0).Value
+                Us(ii) = DataGridView1.Rows(row).Cells(0).Value
                 ' Admin maps to 0; any other value, including an unset cell, maps to 1.
-                L(ii) = IIf(DataGridView1.Rows(ii).Cells(1).Value = "Admin", 0, 1)
+                L(ii) = IIf(DataGridView1.Rows(row).Cells(1).Value = "Admin", 0, 1)
             End If
+            row += 1
         Next
 
         Me.Close()

@@ -153,14 +153,14 @@ Module Terminal
 
     ''' <summary>
     ''' ACK, a six-character length header, the records and the program's ACKs between. The header
-    ''' holds three bytes, each as two characters "0" + digit, weighted &amp;H1000, &amp;H100 and 1;
+    ''' holds three bytes, each as two characters "0" + digit, weighted &amp;H10000, &amp;H100 and 1;
     ''' its value is one more than the number of record bytes.
     ''' </summary>
     Private Sub SendRecords()
         Dim Records() As Byte = IO.File.ReadAllBytes(DataFile)
         Dim Size As Integer = Records.Length + 1
         Dim Header As String = ""
-        For Each Part As Integer In {Size \ &H1000, (Size Mod &H1000) \ &H100, Size Mod &H100}
+        For Each Part As Integer In {Size \ &H10000, (Size \ &H100) Mod &H100, Size Mod &H100}
             Header &= Chr(48 + Part \ 16) & Chr(48 + Part Mod 16)
         Next
         Send({ACK})

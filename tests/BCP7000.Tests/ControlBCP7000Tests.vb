@@ -108,17 +108,32 @@ Public Class ControlBCP7000Tests
         Assert.Equal(New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 255}, Received("S"))
     End Sub
 
+    ''' <summary>
+    ''' The records as the terminal holds them, also more than 65535 bytes of them, where the first
+    ''' byte of the length header counts.
+    ''' </summary>
     <Fact>
     Public Sub ReceiveDataReturnsTheRecords()
         Dim X() As Byte = Nothing
+        Dim Records As String = Environment.GetEnvironmentVariable("RECORDS")
+        Dim Kept() As Byte = IO.File.ReadAllBytes(Records)
         Assert.True(Ctrl.ReceiveData("", X))
-        Assert.Equal(IO.File.ReadAllBytes(Environment.GetEnvironmentVariable("RECORDS")), X)
+        Assert.Equal(Kept, X)
+        Dim Many() As Byte = Enumerable.Repeat(Kept, 700).SelectMany(Function(B) B).ToArray()
+        Try
+            IO.File.WriteAllBytes(Records, Many)
+            Assert.True(Ctrl.ReceiveData("", X))
+            Assert.Equal(Many, X)
+        Finally
+            IO.File.WriteAllBytes(Records, Kept)
+        End Try
     End Sub
 
     ''' <summary>
     ''' An Admin's login (or an empty table) opens the user list, and the list filled there goes
-    ''' back inverted, 16 bytes a user: the ID padded with zeros, then 0 for Admin or 1 for User. A
-    ''' User's login may only change its ID, and four unknown IDs or an empty one are refused.
+    ''' back inverted, 16 bytes a user and no gap where an ID was cleared: the ID padded with zeros,
+    ''' then 0 for Admin or 1 for User. A User's login may only change its ID, and four unknown IDs
+    ''' or an empty one are refused.
     ''' </summary>
     <Fact>
     Public Sub UserListEditsTheTerminalsUserTable()

@@ -43,8 +43,8 @@ Friend Module Terminal
     End Function
 
     ''' <summary>
-    ''' Answers UserList's boxes: the login with LoginID, the user list with 123 as Admin and 456 as
-    ''' User, a new ID with 789.
+    ''' Answers UserList's boxes: the login with LoginID, the user list with 123 as Admin, a row whose
+    ''' ID was cleared and 456 as User, a new ID with 789.
     ''' </summary>
     Public Function UserTable(Optional ByVal LoginID As String = "123") As Action(Of Form)
         Return Sub(F)
@@ -52,6 +52,7 @@ Friend Module Terminal
                        Dim Grid = CType(F.Controls("DataGridView1"), DataGridView)
                        Grid.Rows.Clear()
                        Grid.Rows.Add("123", "Admin")
+                       Grid.Rows.Add("", "User")
                        Grid.Rows.Add("456", "User")
                    Else
                        F.Controls.OfType(Of TextBox)().First().Text = IIf(F.Text = "Login", LoginID, "789")
