@@ -13,8 +13,8 @@ Friend Module ConnectionFields
             Ports.Items.Add(My.Computer.Ports.SerialPortNames(i))
             If My.Computer.Ports.SerialPortNames(i) = MyCOMPort Then b = True
         Next
-        ' As in the other dialogs, at least one serial port must be listed.
-        Ports.Text = IIf(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        ' As in the other dialogs, no port is chosen when none is listed.
+        Ports.Text = If(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
         BaudRates.Text = cBaudRate.ToString
     End Sub
 End Module

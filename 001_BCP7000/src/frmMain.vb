@@ -65,9 +65,12 @@ Public Class frmMain
     End Sub
 
     Private Sub btDownArrow_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btDownArrow.MouseDown
-        ' The 1-pixel shift makes the key look pressed, and MouseUp moves it back.
-        btDownArrow.Left += 1
-        btDownArrow.Top += 1
+        ' For the left button, the 1-pixel shift makes the key look pressed, and MouseUp moves it
+        ' back.
+        If e.Button = MouseButtons.Left Then
+            btDownArrow.Left += 1
+            btDownArrow.Top += 1
+        End If
         ' The menu wraps, so Down from 6 goes to 1.
         If MenuID = 6 Then
             MenuID = 1
@@ -85,8 +88,10 @@ Public Class frmMain
     End Sub
 
     Private Sub btUpArrow_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btUpArrow.MouseDown
-        btUpArrow.Left += 1
-        btUpArrow.Top += 1
+        If e.Button = MouseButtons.Left Then
+            btUpArrow.Left += 1
+            btUpArrow.Top += 1
+        End If
         ' The menu wraps, so Up from 1 goes to 6.
         If MenuID = 1 Then
             MenuID = 6
@@ -112,8 +117,10 @@ Public Class frmMain
     ''' The power key opens the popup menu that holds every command of the program.
     ''' </summary>
     Private Sub btPower_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        btPower.Left += 1
-        btPower.Top += 1
+        If e.Button = MouseButtons.Left Then
+            btPower.Left += 1
+            btPower.Top += 1
+        End If
         PopupMenuStrip.Show(btPower, e.Location)
     End Sub
 
@@ -250,8 +257,10 @@ Public Class frmMain
     End Sub
 
     Private Sub btEnter_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btEnter.MouseDown
-        btEnter.Left += 1
-        btEnter.Top += 1
+        If e.Button = MouseButtons.Left Then
+            btEnter.Left += 1
+            btEnter.Top += 1
+        End If
     End Sub
 
     Private Sub btEnter_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles btEnter.MouseUp

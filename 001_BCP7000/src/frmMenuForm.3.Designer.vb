@@ -361,7 +361,6 @@ Partial Class frmMenuForm
         '
         'RadioButton22
         '
-        Me.RadioButton22.Checked = True
         Me.RadioButton22.Location = New System.Drawing.Point(47, 96)
         Me.RadioButton22.Margin = New System.Windows.Forms.Padding(4)
         Me.RadioButton22.Name = "RadioButton22"

@@ -149,14 +149,15 @@ Partial Public Class frmMenuForm
                 M(10) = M(10) + CByte(&H3)
             End If
 
-            M(2) = IIf(CheckBox43.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
+            ' Bit 5 of M(2) is the Enable of both EAN-13 and UPC-A, set when either box is checked.
+            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
             ' Bit 0 of M(3) is set when any one of these four boxes is checked.
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
             M(12) = IIf(CheckBox38.Checked, M(12) Or CByte(&H4), M(12) And CByte(&HFB))
             M(12) = IIf(CheckBox39.Checked, M(12) And CByte(&HFE), M(12) Or CByte(&H1))
             M(12) = IIf(CheckBox42.Checked, M(12) And CByte(&HFD), M(12) Or CByte(&H2))
             M(30) = IIf(CheckBox40.Checked, M(30) And CByte(&HFD), M(30) Or CByte(&H2))
-            M(2) = IIf(CheckBox48.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
+            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
             M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
             M(12) = IIf(CheckBox45.Checked, M(12) Or CByte(&H20), M(12) And CByte(&HDF))
             M(12) = IIf(CheckBox44.Checked, M(12) And CByte(&HEF), M(12) Or CByte(&H10))

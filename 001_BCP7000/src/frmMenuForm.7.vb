@@ -57,6 +57,7 @@ Partial Public Class frmMenuForm
         ' Setting a button False does not check another button in the group, so both are set.
         RadioButton1.Checked = IIf((M(7) And 4) = 0, True, False)
         RadioButton2.Checked = IIf((M(7) And 4) = 0, False, True)
+        If RadioButton1.Checked Then RadioButton1_Click(RadioButton1, EventArgs.Empty) Else RadioButton2_Click(RadioButton2, EventArgs.Empty)
         ' Each byte is padded to two hex digits. For example, M(16)=&HA and M(17)=&H3F give
         ' "0A3F".
         TextBox1.Text = IIf(M(16) < 16, "0", "") & Hex(M(16)) & IIf(M(17) < 16, "0", "") & Hex(M(17))
@@ -152,6 +153,7 @@ Partial Public Class frmMenuForm
 
         RadioButton4.Checked = IIf(M(7) And &H20, False, True)
         RadioButton3.Checked = IIf(M(7) And &H20, True, False)
+        If RadioButton4.Checked Then RadioButton4_Click(RadioButton4, EventArgs.Empty) Else RadioButton3_Click(RadioButton3, EventArgs.Empty)
         TextBox4.Text = IIf(M(19) < 16, "0", "") & Hex(M(19)) & IIf(M(20) < 16, "0", "") & Hex(M(20))
         TextBox3.Text = IIf(M(19) < 16, "0", "") & Hex(M(19)) & IIf(M(20) < 16, "0", "") & Hex(M(20)) & IIf(M(21) < 16, "0", "") & Hex(M(21))
 
@@ -159,9 +161,11 @@ Partial Public Class frmMenuForm
         CheckBox82.Checked = IIf(M(7) And &H80, True, False)
         CheckBox81.Checked = IIf(M(7) And &H40, True, False)
         ' RadioButton6_Click handles Click, which a programmatic Checked change does not raise.
-        ' These lines therefore leave TextBox6, TextBox5 and their buttons as they were.
+        ' The checked button's handler is therefore called here, for TextBox6, TextBox5 and their
+        ' buttons, as it is for the other pairs.
         RadioButton6.Checked = IIf(M(8) And &H1, False, True)
         RadioButton5.Checked = IIf(M(8) And &H1, True, False)
+        If RadioButton6.Checked Then RadioButton6_Click(RadioButton6, EventArgs.Empty) Else RadioButton5_Click(RadioButton5, EventArgs.Empty)
         TextBox6.Text = IIf(M(22) < 16, "0", "") & Hex(M(22)) & IIf(M(23) < 16, "0", "") & Hex(M(23))
         TextBox5.Text = IIf(M(22) < 16, "0", "") & Hex(M(22)) & IIf(M(23) < 16, "0", "") & Hex(M(23)) & IIf(M(24) < 16, "0", "") & Hex(M(24))
 
@@ -171,6 +175,7 @@ Partial Public Class frmMenuForm
 
         RadioButton8.Checked = IIf(M(8) And &H8, False, True)
         RadioButton7.Checked = IIf(M(8) And &H8, True, False)
+        If RadioButton8.Checked Then RadioButton8_Click(RadioButton8, EventArgs.Empty) Else RadioButton7_Click(RadioButton7, EventArgs.Empty)
         TextBox8.Text = IIf(M(25) < 16, "0", "") & Hex(M(25)) & IIf(M(26) < 16, "0", "") & Hex(M(26))
         TextBox7.Text = IIf(M(25) < 16, "0", "") & Hex(M(25)) & IIf(M(26) < 16, "0", "") & Hex(M(26)) & IIf(M(27) < 16, "0", "") & Hex(M(27))
 

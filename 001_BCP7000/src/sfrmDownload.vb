@@ -19,11 +19,10 @@ Public Class sfrmDownload
                 mIsPortExist = True
             End If
         Next
-        ' IIf evaluates all its arguments, so SerialPortNames(0) is read on every path, and an
-        ' empty port list throws here. A saved port that is no longer present falls back to the
-        ' first one listed. Setting Text on a DropDownList selects the matching item and raises
+        ' A saved port that is no longer present falls back to the first one listed, and to none
+        ' when no port is listed. Setting Text on a DropDownList selects the matching item and raises
         ' SelectedIndexChanged, which writes MyCOMPort.
-        cbbCOMPorts.Text = IIf(mIsPortExist, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        cbbCOMPorts.Text = If(mIsPortExist, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
 
         '  BaudRate
         ComboBox1.Text = cBaudRate.ToString

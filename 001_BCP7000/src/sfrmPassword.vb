@@ -51,9 +51,8 @@ Public Class sfrmPassword
             End If
         Next
         ckbPswdM.Checked = mPswdM
-        ' Needs at least one serial port: IIf evaluates every argument, so SerialPortNames(0) is
-        ' read even when the saved port is found.
-        cbbCOMPorts.Text = IIf(isFindMyPort, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        ' With no serial port listed, no port is chosen.
+        cbbCOMPorts.Text = If(isFindMyPort, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
         ComboBox1.Text = cBaudRate.ToString
     End Sub
 

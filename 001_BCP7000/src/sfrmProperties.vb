@@ -60,7 +60,7 @@ Public Class sfrmProperties
             Else
                 ' Val gives 0 for text like "abc", so that is rejected, while "12abc" reads as 12
                 ' and passes.
-                If Val(tbFixDataLength.Text) = 0 Then
+                If Val(tbFixDataLength.Text) <= 0 Then
                     MsgBox("Fix data length must > 0 ")
                     Exit Sub
                 End If

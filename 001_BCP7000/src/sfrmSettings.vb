@@ -13,7 +13,7 @@ Public Class sfrmSettings
                 b = True
             End If
         Next
-        cbbCOMPorts.Text = IIf(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames(0))
+        cbbCOMPorts.Text = If(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
 
         ComboBox1.Text = cBaudRate.ToString()
     End Sub

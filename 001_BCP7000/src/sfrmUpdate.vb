@@ -15,9 +15,9 @@ Public Class sfrmUpdate
                 b_Found = True
             End If
         Next j
-        ' Falls back to the first listed port when the saved port is missing or empty. With no
-        ' serial ports at all, Item(0) throws.
-        cbbCOMPorts.Text = IIf(b_Found = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames.Item(0), MyCOMPort), My.Computer.Ports.SerialPortNames.Item(0))
+        ' Falls back to the first listed port when the saved port is missing or empty, and to none
+        ' with no serial ports at all.
+        cbbCOMPorts.Text = If(b_Found = True, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames.Item(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
 
         ' In a drop-down list, this only selects a rate when cBaudRate matches one of the four
         ' items. Otherwise nothing is selected and Val gives 0 on OK.

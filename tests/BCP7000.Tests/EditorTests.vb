@@ -182,7 +182,8 @@ Public Class EditorTests
 
     ''' <summary>
     ''' OK without a change keeps Default.mag's block; each option turned over flips its bit, and the
-    ''' editor shows it turned over when it opens again.
+    ''' editor shows it turned over when it opens again. EAN-13 and UPC-A share one Enable bit, set
+    ''' while either is checked.
     ''' </summary>
     <Fact>
     Public Sub BarcodeOptionsSetAndReadBackTheirBits()
@@ -216,10 +217,19 @@ Public Class EditorTests
             Assert.Equal(((Saved(Index) And Bit) <> 0) Xor (Options(I, 3) = 1), Reopened(I))
         Next
         Assert.Equal(Saved, M)
+        Using New Modal(Sub(F)
+                            Part(Of CheckBox)(F, "CheckBox43").Checked = True
+                            Part(Of CheckBox)(F, "CheckBox48").Checked = False
+                            Modal.Press(F, "OK")
+                        End Sub)
+            Command("editToolStripMenuItem")
+        End Using
+        Assert.Equal(&H20, M(2) And &H20)
     End Sub
 
     ''' <summary>
-    ''' EAN-8's Enable 1 and the user-defined code lengths come back selected, and OK keeps them.
+    ''' EAN-8's Enable 1 and the user-defined code lengths come back selected, with the code boxes of
+    ''' the chosen lengths open, and OK keeps them.
     ''' </summary>
     <Fact>
     Public Sub StoredRadioChoicesComeBackAndStay()
@@ -232,11 +242,14 @@ Public Class EditorTests
                             For Each Radio In {23, 2, 3, 5, 7}
                                 Shown.Add(Part(Of RadioButton)(F, "RadioButton" & Radio).Checked)
                             Next
+                            For Box As Integer = 1 To 8
+                                Shown.Add(Part(Of TextBox)(F, "TextBox" & Box).Enabled)
+                            Next
                             Modal.Press(F, "OK")
                         End Sub)
             Command("editToolStripMenuItem")
         End Using
-        Assert.Equal({True, True, True, True, True}, Shown)
+        Assert.Equal({True, True, True, True, True, False, True, True, False, True, False, True, False}, Shown)
         Assert.Equal(Block, M)
     End Sub
 
@@ -295,8 +308,8 @@ Public Class EditorTests
     End Sub
 
     ''' <summary>
-    ''' The data type decides which fields of a line can be edited, lengths stop at 50, and
-    ''' Properties keeps the line's options once its fixed length is given.
+    ''' The data type decides which fields of a line can be edited, lengths stop at 50 (and are
+    ''' kept within a byte), and Properties keeps the line's options once its fixed length is given.
     ''' </summary>
     <Fact>
     Public Sub FormLinesFollowTheirDataTypeAndKeepTheirProperties()
@@ -325,6 +338,10 @@ Public Class EditorTests
                                      Part(Of TextBox)(F, "MaxLength2").Text = "99"
                                      Seen.Add(Part(Of TextBox)(F, "MaxLength2").Text)
                                      Part(Of TextBox)(F, "MaxLength2").Text = "20"
+                                     Part(Of TextBox)(F, "MinLength3").Text = "300"
+                                     Part(Of TextBox)(F, "MaxLength3").Text = "-5"
+                                     Part(Of TabControl)(F, "tbcAPTemplate").SelectedIndex = 1
+                                     Part(Of TabControl)(F, "tbcAPTemplate").SelectedIndex = 0
                                      Part(Of Button)(F, "Property2").PerformClick()
                                      Modal.Press(F, "OK")
                                  End Sub)
@@ -334,6 +351,7 @@ Public Class EditorTests
         Assert.Equal({"00000 50", "10000 50", "10001 50", "11111 50", "50", "Form #1 Line #2"}, Seen)
         With dForm(0)
             Assert.Equal(New Object() {CByte(1), CByte(20), CByte(8), CByte(2), CByte(1), "0001", CByte(1), "P-", CByte(2)}, {.DataType(1), .MaxLength(1), .FixDataLength(1), .Align(1), .InitValue(1), .InitialValue(1), .AddPrefix(1), .Prefix(1), .PrefixLength(1)})
+            Assert.Equal(New Byte() {255, 0}, {.MinLength(2), .MaxLength(2)})
         End With
     End Sub
 

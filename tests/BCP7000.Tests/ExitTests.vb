@@ -1,6 +1,7 @@
 ''' <summary>
 ''' Exit ends the process, so it runs in a process of its own: this assembly started with the
-''' arguments "exit" and a template file, with its settings in a folder of the test's own.
+''' arguments "exit" and a template file, with its settings in a folder of the test's own. So does
+''' a machine without serial ports: a /dev of its own that holds no tty.
 ''' </summary>
 Public Class ExitTests
     <Fact>
@@ -20,6 +21,21 @@ Public Class ExitTests
         Assert.True(LoadVal(File))
         Assert.Equal("Exit", dMenu(0).Caption)
     End Sub
+
+    <Fact>
+    Public Sub ConnectionDialogsOpenWithoutSerialPorts()
+        Dim Home As String = Scratch("")
+        IO.Directory.CreateDirectory(IO.Path.Combine(Home, "dev"))
+        Dim Script As String = "mount -t tmpfs none ""$1/dev"" && for f in null zero random urandom; do touch ""$1/dev/$f"" && mount --bind /dev/$f ""$1/dev/$f""; done && mount --rbind ""$1/dev"" /dev && exec mono ""$0"" noports"
+        Dim Start As New ProcessStartInfo("unshare", "-m sh -c '" & Script & "' """ & GetType(ExitRun).Assembly.Location & """ """ & Home & """") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Start.EnvironmentVariables("XDG_DATA_HOME") = Home
+        Using Child As Process = Process.Start(Start)
+            Dim Shown As String = Child.StandardOutput.ReadToEnd()
+            Assert.True(Child.WaitForExit(60000))
+            Assert.Equal(0, Child.ExitCode)
+            Assert.Equal("sfrmDownload sfrmSettings sfrmPassword sfrmUpdate sfrmKernelVersion sfrmUserID sfrmBrowse ", Shown)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>
@@ -29,6 +45,7 @@ End Class
 ''' </summary>
 Public Module ExitRun
     Public Function Main(ByVal Args() As String) As Integer
+        If Args.Length = 1 AndAlso Args(0) = "noports" Then Return OpenWithoutPorts()
         If Args.Length <> 3 OrElse Args(0) <> "exit" Then Return 2
         Dim Window As New frmMain
         Window.Show()
@@ -39,5 +56,24 @@ Public Module ExitRun
             Part(Of ToolStripMenuItem)(Window, "exitToolStripMenuItem").PerformClick()
         End Using
         Return 1
+    End Function
+
+    ''' <summary>
+    ''' The child of ConnectionDialogsOpenWithoutSerialPorts (argument: noports): opens each
+    ''' connection dialog from the main window and prints the name of each that opens with no port.
+    ''' </summary>
+    Private Function OpenWithoutPorts() As Integer
+        Dim Window As New frmMain
+        Window.Show()
+        mModified = True
+        Using New Modal(Sub(F)
+                            If Part(Of ComboBox)(F, "cbbCOMPorts").Text = "" Then Console.Write(F.Name & " ")
+                            F.Close()
+                        End Sub)
+            For Each Name In {"ProgramToolStripMenuItem", "SToolStripMenuItem", "ChangePasswordToolStripMenuItem", "UpdateKernelToolStripMenuItem", "FirmwareVersionToolStripMenuItem", "UserIDToolStripMenuItem", "receiveDataToolStripMenuItem"}
+                Part(Of ToolStripMenuItem)(Window, Name).PerformClick()
+            Next
+        End Using
+        Return 0
     End Function
 End Module
