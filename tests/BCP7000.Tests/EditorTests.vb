@@ -327,6 +327,7 @@ Public Class EditorTests
                                          Part(Of TextBox)(F, "tbInitialValue").Text = "0001"
                                          Part(Of CheckBox)(F, "cbAddPrefix").Checked = True
                                          Part(Of TextBox)(F, "tbPrefix").Text = "P-"
+                                         Part(Of TextBox)(F, "tbStartPos").Text = "-1"
                                          Part(Of Button)(F, "button1").PerformClick()
                                          Return
                                      End If
@@ -351,7 +352,7 @@ Public Class EditorTests
         Assert.Equal({"00000 50", "10000 50", "10001 50", "11111 50", "50", "Form #1 Line #2"}, Seen)
         With dForm(0)
             Assert.Equal(New Object() {CByte(1), CByte(20), CByte(8), CByte(2), CByte(1), "0001", CByte(1), "P-", CByte(2)}, {.DataType(1), .MaxLength(1), .FixDataLength(1), .Align(1), .InitValue(1), .InitialValue(1), .AddPrefix(1), .Prefix(1), .PrefixLength(1)})
-            Assert.Equal(New Byte() {255, 0}, {.MinLength(2), .MaxLength(2)})
+            Assert.Equal(New Byte() {255, 0, 0}, {.MinLength(2), .MaxLength(2), .BarcodeStartPosition(1)})
         End With
     End Sub
 
