@@ -108,27 +108,27 @@ Partial Public Class frmMenuForm
         dForm(CurrentForm).InputSource(7) = DataSource8.SelectedIndex
 
         ' Empty text gives 0. Otherwise Val reads only the leading number, so "12ab" gives 12 and
-        ' "abc" gives 0. A number outside 0 to 255 is kept within them, so "-5" gives 0, and CByte
-        ' rounds half to even, so "2.5" gives 2.
-        dForm(CurrentForm).MaxLength(0) = IIf(MaxLength1.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength1.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(1) = IIf(MaxLength2.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength2.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(2) = IIf(MaxLength3.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength3.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(3) = IIf(MaxLength4.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength4.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(4) = IIf(MaxLength5.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength5.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(5) = IIf(MaxLength6.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength6.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(6) = IIf(MaxLength7.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength7.Text), 0), 255)))
-        dForm(CurrentForm).MaxLength(7) = IIf(MaxLength8.Text = "", 0, CByte(Math.Min(Math.Max(Val(MaxLength8.Text), 0), 255)))
+        ' "abc" gives 0. ByteOf keeps a number within 0 to 255, so "-5" gives 0, and rounds half to
+        ' even, so "2.5" gives 2.
+        dForm(CurrentForm).MaxLength(0) = IIf(MaxLength1.Text = "", 0, ByteOf(MaxLength1.Text))
+        dForm(CurrentForm).MaxLength(1) = IIf(MaxLength2.Text = "", 0, ByteOf(MaxLength2.Text))
+        dForm(CurrentForm).MaxLength(2) = IIf(MaxLength3.Text = "", 0, ByteOf(MaxLength3.Text))
+        dForm(CurrentForm).MaxLength(3) = IIf(MaxLength4.Text = "", 0, ByteOf(MaxLength4.Text))
+        dForm(CurrentForm).MaxLength(4) = IIf(MaxLength5.Text = "", 0, ByteOf(MaxLength5.Text))
+        dForm(CurrentForm).MaxLength(5) = IIf(MaxLength6.Text = "", 0, ByteOf(MaxLength6.Text))
+        dForm(CurrentForm).MaxLength(6) = IIf(MaxLength7.Text = "", 0, ByteOf(MaxLength7.Text))
+        dForm(CurrentForm).MaxLength(7) = IIf(MaxLength8.Text = "", 0, ByteOf(MaxLength8.Text))
 
         ' These boxes have no clamp like the one on MaxLength, so a typed value such as 300 is
         ' stored as 255 and -1 as 0.
-        dForm(CurrentForm).MinLength(0) = IIf(MinLength1.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength1.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(1) = IIf(MinLength2.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength2.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(2) = IIf(MinLength3.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength3.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(3) = IIf(MinLength4.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength4.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(4) = IIf(MinLength5.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength5.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(5) = IIf(MinLength6.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength6.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(6) = IIf(MinLength7.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength7.Text), 0), 255)))
-        dForm(CurrentForm).MinLength(7) = IIf(MinLength8.Text = "", 0, CByte(Math.Min(Math.Max(Val(MinLength8.Text), 0), 255)))
+        dForm(CurrentForm).MinLength(0) = IIf(MinLength1.Text = "", 0, ByteOf(MinLength1.Text))
+        dForm(CurrentForm).MinLength(1) = IIf(MinLength2.Text = "", 0, ByteOf(MinLength2.Text))
+        dForm(CurrentForm).MinLength(2) = IIf(MinLength3.Text = "", 0, ByteOf(MinLength3.Text))
+        dForm(CurrentForm).MinLength(3) = IIf(MinLength4.Text = "", 0, ByteOf(MinLength4.Text))
+        dForm(CurrentForm).MinLength(4) = IIf(MinLength5.Text = "", 0, ByteOf(MinLength5.Text))
+        dForm(CurrentForm).MinLength(5) = IIf(MinLength6.Text = "", 0, ByteOf(MinLength6.Text))
+        dForm(CurrentForm).MinLength(6) = IIf(MinLength7.Text = "", 0, ByteOf(MinLength7.Text))
+        dForm(CurrentForm).MinLength(7) = IIf(MinLength8.Text = "", 0, ByteOf(MinLength8.Text))
     End Sub
 
     ''' <summary>

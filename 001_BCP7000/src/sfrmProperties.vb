@@ -80,16 +80,16 @@ Public Class sfrmProperties
         dForm(CurrentForm).SuffixLength(CurrentLine) = IIf(tbSurfix.Text = "", 0, Len(tbSurfix.Text))
 
         dForm(CurrentForm).ReadPartialBarcode(CurrentLine) = IIf(cbReadPartialBarcode.Checked, 1, 0)
-        ' A typed position or length outside 0 to 255 is kept within them.
-        dForm(CurrentForm).BarcodeStartPosition(CurrentLine) = IIf(tbStartPos.Text = "", 0, Math.Min(Math.Max(Val(tbStartPos.Text), 0), 255))
-        dForm(CurrentForm).BarcodeMaxLength(CurrentLine) = IIf(tbMaxLength.Text = "", 0, Math.Min(Math.Max(Val(tbMaxLength.Text), 0), 255))
+        ' ByteOf keeps a typed position or length within 0 to 255.
+        dForm(CurrentForm).BarcodeStartPosition(CurrentLine) = IIf(tbStartPos.Text = "", 0, ByteOf(tbStartPos.Text))
+        dForm(CurrentForm).BarcodeMaxLength(CurrentLine) = IIf(tbMaxLength.Text = "", 0, ByteOf(tbMaxLength.Text))
 
 
         dForm(CurrentForm).AutoENTER(CurrentLine) = IIf(cbAutoEnter.Checked, 1, 0) 'Add Auto ENTER
 
         If (cbFixdata.Checked = True) Then
             ' A length of 0 with Align 0 is what the load step reads as fixed length being off.
-            dForm(CurrentForm).FixDataLength(CurrentLine) = Math.Min(Val(tbFixDataLength.Text), 255)
+            dForm(CurrentForm).FixDataLength(CurrentLine) = ByteOf(tbFixDataLength.Text)
             dForm(CurrentForm).Align(CurrentLine) = cbxAlign.SelectedIndex + 1
         Else
             dForm(CurrentForm).FixDataLength(CurrentLine) = 0

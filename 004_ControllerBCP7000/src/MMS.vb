@@ -206,6 +206,15 @@ Public Module MMS
     End Function
 
     ''' <summary>
+    ''' The byte a template keeps for a number typed into a length or position box: Val of the text
+    ''' kept within 0 to 255, then rounded half to even, so "-5" gives 0, "300" gives 255 and "2.5"
+    ''' gives 2.
+    ''' </summary>
+    Public Function ByteOf(ByVal Text As String) As Byte
+        Return CByte(Math.Min(Math.Max(Val(Text), 0), 255))
+    End Function
+
+    ''' <summary>
     ''' A copy of a menu or form record whose arrays are copies too, so that the backups Cancel puts
     ''' back do not change with the record being edited.
     ''' </summary>
