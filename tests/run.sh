@@ -13,7 +13,9 @@ export RECORDS=/tmp/bcp7000-test-records.txt
 cp stubs/terminal/records.txt "$RECORDS"
 pids=()
 if [ -z "${DISPLAY:-}" ]; then
-  # Xvfb picks a free display and writes its number once it is ready.
+  # Xvfb picks a free display and writes its number once it is ready; a number left by an
+  # earlier run must not be taken for it.
+  rm -f /tmp/bcp7000-test-display
   Xvfb -displayfd 3 -screen 0 1280x1024x24 3>/tmp/bcp7000-test-display >/dev/null 2>&1 & pids+=($!)
   for _ in $(seq 100); do [ -s /tmp/bcp7000-test-display ] && break; sleep 0.1; done
   export DISPLAY=:$(cat /tmp/bcp7000-test-display)
