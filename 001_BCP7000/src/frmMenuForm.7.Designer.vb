@@ -1,4 +1,0 @@
-Partial Class frmMenuForm
-    Inherits System.Windows.Forms.Form
-
-End Class
