@@ -5,7 +5,6 @@ Imports ControllerBCP7000.MMS
 Partial Public Class frmMenuForm
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
     ''' <summary>
     ''' Returns True only at the end, after every length check has passed. Any failed check leaves
     ''' the function returning the default False, while bits already written to M stay written.
@@ -390,5 +389,4 @@ Partial Public Class frmMenuForm
             End If
         End If
     End Function
-#End Region
 End Class

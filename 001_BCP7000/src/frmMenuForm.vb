@@ -1,7 +1,5 @@
 Partial Public Class frmMenuForm
 Inherits System.Windows.Forms.Form
-#Region "Class Interface part"
-#Region "Class Components"
 
 ''' <summary>
 ''' Declared WithEvents so handlers can attach through Handles clauses; assigning another
@@ -86,6 +84,4 @@ Private WithEvents DataType7 As System.Windows.Forms.ComboBox
 Private WithEvents DataType6 As System.Windows.Forms.ComboBox
 Private WithEvents DataType5 As System.Windows.Forms.ComboBox
 Private WithEvents DataType4 As System.Windows.Forms.ComboBox
-#End Region
-#End Region
 End Class
