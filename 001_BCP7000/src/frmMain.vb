@@ -17,7 +17,6 @@ Public Class frmMain
     ''' "0000".
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim mMonthStr As String
         Dim mDayStr As String
         Dim mMonth As String
         Dim mTime As String

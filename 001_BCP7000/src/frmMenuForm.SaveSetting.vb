@@ -281,8 +281,6 @@ Partial Public Class frmMenuForm
                 TextBox4.Focus()
             ElseIf TextBox3.TextLength <> 6 Then
 
-                Dim ss As String = TextBox3.Text.ToString
-
                 MsgBox("User define length must six characters. ", MsgBoxStyle.Exclamation)
                 tbcAPTemplate.SelectedIndex = 2
                 BarcodeConfig.SelectedIndex = 14

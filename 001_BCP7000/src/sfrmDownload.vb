@@ -39,10 +39,6 @@ Public Class sfrmDownload
         Dim SendByte(0) As Byte
         Dim I, J, K, intCount As Integer
         Dim ToBuffer() As Byte
-        Dim M_AnsciiCode As System.Text.Encoding = System.Text.Encoding.Unicode
-        Dim sEncoding As System.Text.Encoding
-
-        sEncoding = System.Text.Encoding.GetEncoding(0)
 
         ' PortName cannot be changed while the port is open, so the port is closed first.
         If SerialPort1.IsOpen Then SerialPort1.Close()
@@ -356,7 +352,6 @@ Public Class sfrmDownload
     ''' </summary>
     Private Function ConvertCode(ByVal mT As Integer) As Byte
         Dim xbyte(1) As Byte
-        Dim M1 As String
 
         If mT > 128 Then
             xbyte(1) = Int(mT / 256)
@@ -365,7 +360,6 @@ Public Class sfrmDownload
             Dim sTargetEncoding As System.Text.Encoding
             Dim sTargetName As String
             Dim sTargetBytes() As Byte
-            M1 = My.Application.Culture.EnglishName
             sTargetName = My.Application.Culture.EnglishName.Substring(0, 2)
 
             Select Case (sTargetName)

@@ -949,10 +949,7 @@ Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
     Dim Land As Integer
     ' This local String hides the Val function inside this method.
     Dim Val As String
-    Dim PStart As Integer
-    Dim PLen As Integer
     Dim T
-    Dim S() As Byte
 
     Dim pBar As New sfrmPprgressBar
 
