@@ -44,8 +44,8 @@ Partial Class frmMain
         Me.toolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.downloadProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.SettingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.ChangePasswordToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.UpdateKernelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -263,7 +263,7 @@ Partial Class frmMain
         '
         'downloadProgramToolStripMenuItem
         '
-        Me.downloadProgramToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgramToolStripMenuItem, Me.SToolStripMenuItem, Me.ToolStripMenuItem1, Me.ChangePasswordToolStripMenuItem, Me.ToolStripSeparator4, Me.UpdateKernelToolStripMenuItem, Me.FirmwareVersionToolStripMenuItem, Me.ToolStripSeparator5, Me.UserIDToolStripMenuItem})
+        Me.downloadProgramToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ProgramToolStripMenuItem, Me.SettingToolStripMenuItem, Me.ToolStripSeparator6, Me.ChangePasswordToolStripMenuItem, Me.ToolStripSeparator4, Me.UpdateKernelToolStripMenuItem, Me.FirmwareVersionToolStripMenuItem, Me.ToolStripSeparator5, Me.UserIDToolStripMenuItem})
         Me.downloadProgramToolStripMenuItem.Name = "downloadProgramToolStripMenuItem"
         Me.downloadProgramToolStripMenuItem.Size = New System.Drawing.Size(166, 24)
         Me.downloadProgramToolStripMenuItem.Text = "&Download"
@@ -274,16 +274,16 @@ Partial Class frmMain
         Me.ProgramToolStripMenuItem.Size = New System.Drawing.Size(204, 24)
         Me.ProgramToolStripMenuItem.Text = "&Program"
         '
-        'SToolStripMenuItem
+        'SettingToolStripMenuItem
         '
-        Me.SToolStripMenuItem.Name = "SToolStripMenuItem"
-        Me.SToolStripMenuItem.Size = New System.Drawing.Size(204, 24)
-        Me.SToolStripMenuItem.Text = "&Setting"
+        Me.SettingToolStripMenuItem.Name = "SettingToolStripMenuItem"
+        Me.SettingToolStripMenuItem.Size = New System.Drawing.Size(204, 24)
+        Me.SettingToolStripMenuItem.Text = "&Setting"
         '
-        'ToolStripMenuItem1
+        'ToolStripSeparator6
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(201, 6)
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(201, 6)
         '
         'ChangePasswordToolStripMenuItem
         '
@@ -409,10 +409,10 @@ Partial Class frmMain
     Private WithEvents exitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents SToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpdateKernelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FirmwareVersionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ChangePasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator

@@ -404,11 +404,11 @@ Public Class frmMain
         sfrmPassword.ShowDialog()
     End Sub
 
-    Private Sub SToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SToolStripMenuItem.Click
+    Private Sub SettingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingToolStripMenuItem.Click
         sfrmSettings.ShowDialog()
     End Sub
 
-    Private Sub UserIDToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserIDToolStripMenuItem.Click
+    Private Sub UserIDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserIDToolStripMenuItem.Click
         sfrmUserID.ShowDialog()
     End Sub
 End Class

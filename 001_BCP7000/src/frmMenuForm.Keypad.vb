@@ -3,59 +3,59 @@ Partial Public Class frmMenuForm
 
     ''' <summary>
     ''' Returns True when mTxt equals the text of any code ID box except the one paired with button
-    ''' number mI. Each box pairs with the button numbered 36 higher, so "45" skips TextBox9 and
+    ''' number mNo. Each box pairs with the button numbered 36 higher, so "45" skips TextBox9 and
     ''' "59" skips TextBox23. This keeps the box being edited from being counted as its own
     ''' duplicate.
     ''' </summary>
-    Private Function CompareText(ByVal mI As String, ByVal mTxt As String) As Boolean
+    Private Function CompareText(ByVal mNo As String, ByVal mTxt As String) As Boolean
         ' There is no early exit. All fifteen boxes are checked, and any single match leaves the
         ' result True.
         CompareText = False
-        ' mI must be the button number, not the box number. Passing "9" would skip no box, and the
+        ' mNo must be the button number, not the box number. Passing "9" would skip no box, and the
         ' edited box would then always match itself.
-        If mI <> "45" Then
+        If mNo <> "45" Then
             If TextBox9.Text = mTxt Then CompareText = True
         End If
-        If mI <> "46" Then
+        If mNo <> "46" Then
             If TextBox10.Text = mTxt Then CompareText = True
         End If
-        If mI <> "47" Then
+        If mNo <> "47" Then
             If TextBox11.Text = mTxt Then CompareText = True
         End If
-        If mI <> "48" Then
+        If mNo <> "48" Then
             If TextBox12.Text = mTxt Then CompareText = True
         End If
-        If mI <> "49" Then
+        If mNo <> "49" Then
             If TextBox13.Text = mTxt Then CompareText = True
         End If
-        If mI <> "50" Then
+        If mNo <> "50" Then
             If TextBox14.Text = mTxt Then CompareText = True
         End If
-        If mI <> "51" Then
+        If mNo <> "51" Then
             If TextBox15.Text = mTxt Then CompareText = True
         End If
-        If mI <> "52" Then
+        If mNo <> "52" Then
             If TextBox16.Text = mTxt Then CompareText = True
         End If
-        If mI <> "53" Then
+        If mNo <> "53" Then
             If TextBox17.Text = mTxt Then CompareText = True
         End If
-        If mI <> "54" Then
+        If mNo <> "54" Then
             If TextBox18.Text = mTxt Then CompareText = True
         End If
-        If mI <> "55" Then
+        If mNo <> "55" Then
             If TextBox19.Text = mTxt Then CompareText = True
         End If
-        If mI <> "56" Then
+        If mNo <> "56" Then
             If TextBox20.Text = mTxt Then CompareText = True
         End If
-        If mI <> "57" Then
+        If mNo <> "57" Then
             If TextBox21.Text = mTxt Then CompareText = True
         End If
-        If mI <> "58" Then
+        If mNo <> "58" Then
             If TextBox22.Text = mTxt Then CompareText = True
         End If
-        If mI <> "59" Then
+        If mNo <> "59" Then
             If TextBox23.Text = mTxt Then CompareText = True
         End If
     End Function

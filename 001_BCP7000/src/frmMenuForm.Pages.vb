@@ -8,7 +8,7 @@ Partial Public Class frmMenuForm
     ''' Fills the menu controls from dMenu(mMenu), which must hold ten items and ten next targets
     ''' (indexes 0 to 9).
     ''' </summary>
-    Private Sub RedrewMenu(ByVal mMenu As Integer)
+    Private Sub RedrawMenu(ByVal mMenu As Integer)
         cbMenuESC.SelectedIndex = idConvert(dMenu(mMenu).Esc)
         tbCaption.Text = dMenu(mMenu).Caption
         ' Data is a bit set: 1 = bPass, 2 = bSaveCap, 4 = bSaveSel. For example, Data = 5 checks
@@ -45,7 +45,7 @@ Partial Public Class frmMenuForm
 			SaveCurrentMenu()
 		End If
 		CurrentMenu = cbMenuName.SelectedIndex
-		RedrewMenu(CurrentMenu)
+		RedrawMenu(CurrentMenu)
 	End Sub
 	
     ''' <summary>
@@ -61,9 +61,9 @@ Partial Public Class frmMenuForm
         tbcAPTemplate.SelectedIndex = 0
         MyTab = 0
         cbName.SelectedIndex = 0
-        Call RedrewForm(0)
+        Call RedrawForm(0)
         cbMenuName.SelectedIndex = 0
-        Call RedrewMenu(0)
+        Call RedrawMenu(0)
         Call RedrawBarcode()
         ' Only 129 shows "Form1". Any other value shows "Menu1".
         cbStartFrom.Text = IIf(StartFrom = 129, "Form1", "Menu1")
@@ -193,10 +193,10 @@ Partial Public Class frmMenuForm
             SaveCurrentForm()
         End If
         CurrentForm = cbName.SelectedIndex
-        Call RedrewForm(CurrentForm)
+        Call RedrawForm(CurrentForm)
     End Sub
 
-    Private Sub RedrewForm(ByVal mForm As Integer)
+    Private Sub RedrawForm(ByVal mForm As Integer)
         ' Esc and NextItem pass through idConvert. DateStamp, TimeStamp and Record are used
         ' directly as list indexes.
         cbESC.SelectedIndex = idConvert(dForm(mForm).Esc)

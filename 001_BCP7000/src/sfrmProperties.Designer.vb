@@ -32,10 +32,10 @@ Partial Class sfrmProperties
         Me.cbxAlign = New System.Windows.Forms.ComboBox()
         Me.tbFixDataLength = New System.Windows.Forms.TextBox()
         Me.cbFixdata = New System.Windows.Forms.CheckBox()
-        Me.cbAddSurfix = New System.Windows.Forms.CheckBox()
+        Me.cbAddSuffix = New System.Windows.Forms.CheckBox()
         Me.cbAddPrefix = New System.Windows.Forms.CheckBox()
         Me.cbInitValue = New System.Windows.Forms.CheckBox()
-        Me.tbSurfix = New System.Windows.Forms.TextBox()
+        Me.tbSuffix = New System.Windows.Forms.TextBox()
         Me.tbPrefix = New System.Windows.Forms.TextBox()
         Me.tbInitialValue = New System.Windows.Forms.TextBox()
         Me.label2 = New System.Windows.Forms.Label()
@@ -152,10 +152,10 @@ Partial Class sfrmProperties
         Me.groupBox1.Controls.Add(Me.cbxAlign)
         Me.groupBox1.Controls.Add(Me.tbFixDataLength)
         Me.groupBox1.Controls.Add(Me.cbFixdata)
-        Me.groupBox1.Controls.Add(Me.cbAddSurfix)
+        Me.groupBox1.Controls.Add(Me.cbAddSuffix)
         Me.groupBox1.Controls.Add(Me.cbAddPrefix)
         Me.groupBox1.Controls.Add(Me.cbInitValue)
-        Me.groupBox1.Controls.Add(Me.tbSurfix)
+        Me.groupBox1.Controls.Add(Me.tbSuffix)
         Me.groupBox1.Controls.Add(Me.tbPrefix)
         Me.groupBox1.Controls.Add(Me.tbInitialValue)
         Me.groupBox1.Location = New System.Drawing.Point(19, 33)
@@ -200,17 +200,17 @@ Partial Class sfrmProperties
         Me.cbFixdata.Text = "Fix data length"
         Me.cbFixdata.UseVisualStyleBackColor = True
         '
-        'cbAddSurfix
+        'cbAddSuffix
         '
-        Me.cbAddSurfix.AutoSize = True
-        Me.cbAddSurfix.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.cbAddSurfix.Location = New System.Drawing.Point(19, 135)
-        Me.cbAddSurfix.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.cbAddSurfix.Name = "cbAddSurfix"
-        Me.cbAddSurfix.Size = New System.Drawing.Size(129, 21)
-        Me.cbAddSurfix.TabIndex = 9
-        Me.cbAddSurfix.Text = "Add suffix code"
-        Me.cbAddSurfix.UseVisualStyleBackColor = True
+        Me.cbAddSuffix.AutoSize = True
+        Me.cbAddSuffix.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.cbAddSuffix.Location = New System.Drawing.Point(19, 135)
+        Me.cbAddSuffix.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.cbAddSuffix.Name = "cbAddSuffix"
+        Me.cbAddSuffix.Size = New System.Drawing.Size(129, 21)
+        Me.cbAddSuffix.TabIndex = 9
+        Me.cbAddSuffix.Text = "Add suffix code"
+        Me.cbAddSuffix.UseVisualStyleBackColor = True
         '
         'cbAddPrefix
         '
@@ -236,15 +236,15 @@ Partial Class sfrmProperties
         Me.cbInitValue.Text = "Initial value or text"
         Me.cbInitValue.UseVisualStyleBackColor = True
         '
-        'tbSurfix
+        'tbSuffix
         '
-        Me.tbSurfix.Enabled = False
-        Me.tbSurfix.Location = New System.Drawing.Point(163, 132)
-        Me.tbSurfix.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.tbSurfix.MaxLength = 10
-        Me.tbSurfix.Name = "tbSurfix"
-        Me.tbSurfix.Size = New System.Drawing.Size(66, 25)
-        Me.tbSurfix.TabIndex = 6
+        Me.tbSuffix.Enabled = False
+        Me.tbSuffix.Location = New System.Drawing.Point(163, 132)
+        Me.tbSuffix.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.tbSuffix.MaxLength = 10
+        Me.tbSuffix.Name = "tbSuffix"
+        Me.tbSuffix.Size = New System.Drawing.Size(66, 25)
+        Me.tbSuffix.TabIndex = 6
         '
         'tbPrefix
         '
@@ -328,10 +328,10 @@ Partial Class sfrmProperties
     Private WithEvents cbAutoEnter As System.Windows.Forms.CheckBox
     Private WithEvents cbReadPartialBarcode As System.Windows.Forms.CheckBox
     Private WithEvents groupBox1 As System.Windows.Forms.GroupBox
-    Private WithEvents cbAddSurfix As System.Windows.Forms.CheckBox
+    Private WithEvents cbAddSuffix As System.Windows.Forms.CheckBox
     Private WithEvents cbAddPrefix As System.Windows.Forms.CheckBox
     Private WithEvents cbInitValue As System.Windows.Forms.CheckBox
-    Private WithEvents tbSurfix As System.Windows.Forms.TextBox
+    Private WithEvents tbSuffix As System.Windows.Forms.TextBox
     Private WithEvents tbPrefix As System.Windows.Forms.TextBox
     Private WithEvents tbInitialValue As System.Windows.Forms.TextBox
     Private WithEvents label2 As System.Windows.Forms.Label

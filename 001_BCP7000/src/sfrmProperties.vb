@@ -18,8 +18,8 @@ Public Class sfrmProperties
         cbAddPrefix.Checked = IIf(dForm(CurrentForm).AddPrefix(CurrentLine) = 0, False, True)
         tbPrefix.Text = dForm(CurrentForm).Prefix(CurrentLine)
 
-        cbAddSurfix.Checked = IIf(dForm(CurrentForm).AddSuffix(CurrentLine) = 0, False, True)
-        tbSurfix.Text = dForm(CurrentForm).Suffix(CurrentLine)
+        cbAddSuffix.Checked = IIf(dForm(CurrentForm).AddSuffix(CurrentLine) = 0, False, True)
+        tbSuffix.Text = dForm(CurrentForm).Suffix(CurrentLine)
 
         cbReadPartialBarcode.Checked = IIf(dForm(CurrentForm).ReadPartialBarcode(CurrentLine) = 0, False, True)
         tbStartPos.Text = dForm(CurrentForm).BarcodeStartPosition(CurrentLine).ToString
@@ -42,12 +42,12 @@ Public Class sfrmProperties
         ' on OK.
         If mFix Then
             cbAddPrefix.Enabled = False
-            cbAddSurfix.Enabled = False
+            cbAddSuffix.Enabled = False
             cbReadPartialBarcode.Enabled = False
             cbAutoEnter.Enabled = False
         Else
             cbAddPrefix.Enabled = True
-            cbAddSurfix.Enabled = True
+            cbAddSuffix.Enabled = True
             cbReadPartialBarcode.Enabled = True
             cbAutoEnter.Enabled = True
         End If
@@ -75,9 +75,9 @@ Public Class sfrmProperties
         ' The stored length follows the text even when the prefix is turned off, so "AB" gives 2.
         dForm(CurrentForm).PrefixLength(CurrentLine) = IIf(tbPrefix.Text = "", 0, Len(tbPrefix.Text))
 
-        dForm(CurrentForm).AddSuffix(CurrentLine) = IIf(cbAddSurfix.Checked, 1, 0)
-        dForm(CurrentForm).Suffix(CurrentLine) = tbSurfix.Text
-        dForm(CurrentForm).SuffixLength(CurrentLine) = IIf(tbSurfix.Text = "", 0, Len(tbSurfix.Text))
+        dForm(CurrentForm).AddSuffix(CurrentLine) = IIf(cbAddSuffix.Checked, 1, 0)
+        dForm(CurrentForm).Suffix(CurrentLine) = tbSuffix.Text
+        dForm(CurrentForm).SuffixLength(CurrentLine) = IIf(tbSuffix.Text = "", 0, Len(tbSuffix.Text))
 
         dForm(CurrentForm).ReadPartialBarcode(CurrentLine) = IIf(cbReadPartialBarcode.Checked, 1, 0)
         ' ByteOf keeps a typed position or length within 0 to 255.
@@ -118,11 +118,11 @@ Public Class sfrmProperties
         End If
     End Sub
 
-    Private Sub cbAddSurfix_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAddSurfix.CheckedChanged
-        If cbAddSurfix.Checked Then
-            tbSurfix.Enabled = True
+    Private Sub cbAddSuffix_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbAddSuffix.CheckedChanged
+        If cbAddSuffix.Checked Then
+            tbSuffix.Enabled = True
         Else
-            tbSurfix.Enabled = False
+            tbSuffix.Enabled = False
         End If
     End Sub
 

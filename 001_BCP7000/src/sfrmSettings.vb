@@ -106,15 +106,15 @@ Public Class sfrmSettings
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim aX, aY, aZ, aW As String
-        aW = Now.Year.ToString
+        Dim mDay, mMonth, mTime, mYear As String
+        mYear = Now.Year.ToString
         ' Three-letter month names are packed end to end. Month m starts at (m-1)*3, so April
         ' starts at 9.
-        aY = "JanFebMarAprMayJunJulAugSepOctNovDec"
-        aZ = Now.TimeOfDay.ToString
-        aX = Now.Day.ToString
+        mMonth = "JanFebMarAprMayJunJulAugSepOctNovDec"
+        mTime = Now.TimeOfDay.ToString
+        mDay = Now.Day.ToString
         ' The first 8 characters of TimeOfDay give hh:mm:ss and drop the fraction.
-        Label4.Text = aW & "   " & aY.Substring((Now.Month - 1) * 3, 3) & "   " & aX & ",  " & aZ.Substring(0, 8)
+        Label4.Text = mYear & "   " & mMonth.Substring((Now.Month - 1) * 3, 3) & "   " & mDay & ",  " & mTime.Substring(0, 8)
 
     End Sub
 

@@ -38,10 +38,10 @@ Public Class sfrmUpdate
         ctrlBCP.PortName = cbbCOMPorts.Text()
         ctrlBCP.BaudRate = Val(ComboBox1.Text)
 
-        ' UpdateKernal runs on the UI thread, so pending repaints are flushed before it blocks.
+        ' UpdateKernel runs on the UI thread, so pending repaints are flushed before it blocks.
         My.Application.DoEvents()
         Refresh()
-        If ctrlBCP.UpdateKernal(tbPassword.Text, FolderBrowserDialog1.SelectedPath) = True Then
+        If ctrlBCP.UpdateKernel(tbPassword.Text, FolderBrowserDialog1.SelectedPath) = True Then
             MsgBox("OK. ")
             Me.Close()
         Else

@@ -263,7 +263,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                     If J <= Len(dMenu(I).Caption) Then
                         ' Each character becomes one byte through ConvertCode; characters past
                         ' position 18 are not sent.
-                        S(J - 1) = ConvertCode([AscW](Mid(dMenu(I).Caption, J, 1)))
+                        S(J - 1) = ConvertCode(AscW(Mid(dMenu(I).Caption, J, 1)))
                     Else
                         S(J - 1) = 0
                     End If
@@ -273,7 +273,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                 For J = 0 To 9
                     For K = 1 To 18
                         If K <= Len(dMenu(I).Item(J)) Then
-                            S(K - 1) = ConvertCode([AscW](Mid(dMenu(I).Item(J), K, 1)))
+                            S(K - 1) = ConvertCode(AscW(Mid(dMenu(I).Item(J), K, 1)))
                         Else
                             S(K - 1) = 0
                         End If
@@ -306,7 +306,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                     ReDim S(17)
                     For K = 1 To 18
                         If K <= Len(dForm(I).Prompt(J).ToString) Then
-                            S(K - 1) = ConvertCode([AscW](Mid(dForm(I).Prompt(J).ToString, K, 1)))
+                            S(K - 1) = ConvertCode(AscW(Mid(dForm(I).Prompt(J).ToString, K, 1)))
                         Else
                             S(K - 1) = 0
                         End If
@@ -316,7 +316,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                     ReDim S(49)
                     For K = 1 To 50
                         If K <= Len(dForm(I).InitialValue(J).ToString) Then
-                            S(K - 1) = ConvertCode([AscW](Mid(dForm(I).InitialValue(J).ToString, K, 1)))
+                            S(K - 1) = ConvertCode(AscW(Mid(dForm(I).InitialValue(J).ToString, K, 1)))
                         Else
                             S(K - 1) = 0
                         End If
@@ -326,7 +326,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                     ReDim S(9)
                     For K = 1 To 10
                         If K <= Len(dForm(I).Prefix(J).ToString) Then
-                            S(K - 1) = ConvertCode([AscW](Mid(dForm(I).Prefix(J).ToString, K, 1)))
+                            S(K - 1) = ConvertCode(AscW(Mid(dForm(I).Prefix(J).ToString, K, 1)))
                         Else
                             S(K - 1) = 0
                         End If
@@ -337,7 +337,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
                     ' overwrites all of them.
                     For K = 1 To 10
                         If K <= Len(dForm(I).Suffix(J).ToString) Then
-                            S(K - 1) = ConvertCode([AscW](Mid(dForm(I).Suffix(J).ToString, K, 1)))
+                            S(K - 1) = ConvertCode(AscW(Mid(dForm(I).Suffix(J).ToString, K, 1)))
                         Else
                             S(K - 1) = 0
                         End If
@@ -562,15 +562,15 @@ Public Function AutoPowerOff(ByVal mPass As String, ByVal PowerOffMinutes As Int
 
 End Function
 
-Public Function LCDBackLight(ByVal mPass As String, ByVal InTurnTimeInterval As Integer) As Boolean
+Public Function LCDBackLight(ByVal mPass As String, ByVal BackLightTime As Integer) As Boolean
     Dim BackLight(1) As Byte
 
     If Len(mPass) > 10 Then Return False
     ' The byte is assigned before the range check, so a value outside 0 to 255 throws
     ' OverflowException to the caller. Of the remaining values, only 0 to 60 and exactly 255 are
     ' sent.
-    BackLight(0) = InTurnTimeInterval
-    If InTurnTimeInterval > 60 And InTurnTimeInterval < 255 Then Return False
+    BackLight(0) = BackLightTime
+    If BackLightTime > 60 And BackLightTime < 255 Then Return False
 
     If SerialPort1.IsOpen Then SerialPort1.Close()
 
@@ -710,7 +710,7 @@ End Function
 ''' Requires U1.pkb to U6.pkb in mPath, each exactly &amp;H10000 (65536) bytes; otherwise it returns
 ''' False before touching the port. A backslash is appended when mPath lacks one.
 ''' </summary>
-Public Function UpdateKernal(ByVal mPass As String, ByVal mPath As String) As Boolean
+Public Function UpdateKernel(ByVal mPass As String, ByVal mPath As String) As Boolean
     Dim i As Long
     Dim j As Long
     Dim B() As Byte
@@ -946,9 +946,8 @@ End Function
 Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
     Dim I As Integer
     Dim J As Integer
-    Dim Land As Integer
-    ' This local String hides the Val function inside this method.
-    Dim Val As String
+    Dim Length As Integer
+    Dim Header As String
     Dim T
 
     Dim pBar As New sfrmPprgressBar
@@ -1007,8 +1006,8 @@ Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
                 End If
             Loop
 
-            Val = SerialPort1.ReadExisting
-            If Len(Val) <> 6 Then
+            Header = SerialPort1.ReadExisting
+            If Len(Header) <> 6 Then
                 If SerialPort1.IsOpen Then SerialPort1.Close()
                 pBar.Close()
                 MsgBox("Communications Error")
@@ -1017,26 +1016,26 @@ Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
             ' Each pair of characters forms one byte as digit * &H10 + digit, each digit taken as
             ' its code minus "0". The three bytes are weighted &H10000, &H100 and 1. Example:
             ' "001234" gives 0 + &H12 * &H100 + &H34 = 4660.
-            Land = ((Asc(Val.Substring(0, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(1, 1)) - Asc("0"))) * &H10000
-            Land += ((Asc(Val.Substring(2, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(3, 1)) - Asc("0"))) * &H100
-            Land += ((Asc(Val.Substring(4, 1)) - Asc("0")) * &H10 + (Asc(Val.Substring(5, 1)) - Asc("0")))
+            Length = ((Asc(Header.Substring(0, 1)) - Asc("0")) * &H10 + (Asc(Header.Substring(1, 1)) - Asc("0"))) * &H10000
+            Length += ((Asc(Header.Substring(2, 1)) - Asc("0")) * &H10 + (Asc(Header.Substring(3, 1)) - Asc("0"))) * &H100
+            Length += ((Asc(Header.Substring(4, 1)) - Asc("0")) * &H10 + (Asc(Header.Substring(5, 1)) - Asc("0")))
 
             SerialPort1.Write(ACK)
 
-            ' The record array is one shorter than the header value: 4660 gives Land = 4659 and
+            ' The record array is one shorter than the header value: 4660 gives Length = 4659 and
             ' X(0 To 4658).
-            Land = Land - 1
+            Length = Length - 1
 
-            ReDim X(Land - 1)
+            ReDim X(Length - 1)
 
-            pBar.ProgressBar1.Maximum = Land
+            pBar.ProgressBar1.Maximum = Length
 
             I = 0
             T = My.Computer.Clock.TickCount
             ' The 5 s timeout restarts after every chunk, so it limits idle time, not the whole
             ' transfer. Read copies everything buffered at offset I. More bytes than X can hold
             ' throws and ends in the Catch.
-            Do While I < Land
+            Do While I < Length
                 If SerialPort1.BytesToRead > 0 Then
                     J = SerialPort1.BytesToRead
                     SerialPort1.Read(X, I, J)

@@ -83,9 +83,9 @@ Public Class ControlBCP7000Tests
     End Sub
 
     <Fact>
-    Public Sub UpdateKernalSendsEachFileReversedAndInverted()
+    Public Sub UpdateKernelSendsEachFileReversedAndInverted()
         Forget("I")
-        Assert.True(Ctrl.UpdateKernal("", KernelFolder()))
+        Assert.True(Ctrl.UpdateKernel("", KernelFolder()))
         Dim Sent() As Byte = Received("I")
         Assert.Equal(4 * &H8000 + &H3000 + &H5F00, Sent.Length)
         ' Each block starts with the last byte of its file, inverted: (65535 + j) Mod 251 Xor &HFF.
@@ -200,6 +200,6 @@ Public Class ControlBCP7000Tests
 
         Dim Folder As String = KernelFolder()
         IO.File.Delete(IO.Path.Combine(Folder, "U6.pkb"))
-        Assert.False(Ctrl.UpdateKernal("", Folder))
+        Assert.False(Ctrl.UpdateKernel("", Folder))
     End Sub
 End Class

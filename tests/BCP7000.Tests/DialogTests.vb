@@ -49,7 +49,7 @@ Public Class DialogTests
                                      Opened = S.TrackBar1.Value * 10000 + S.TrackBar4.Value
                                      S.Button3.PerformClick()
                                  End Sub)
-            Command("SToolStripMenuItem")
+            Command("SettingToolStripMenuItem")
             Assert.Equal({"OK.", "O.K.", "OK.", "OK."}, Boxes.Messages)
         End Using
         Assert.Equal({CByte(120)}, Received("T"))

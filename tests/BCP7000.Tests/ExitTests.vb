@@ -70,7 +70,7 @@ Public Module ExitRun
                             If Part(Of ComboBox)(F, "cbbCOMPorts").Text = "" Then Console.Write(F.Name & " ")
                             F.Close()
                         End Sub)
-            For Each Name In {"ProgramToolStripMenuItem", "SToolStripMenuItem", "ChangePasswordToolStripMenuItem", "UpdateKernelToolStripMenuItem", "FirmwareVersionToolStripMenuItem", "UserIDToolStripMenuItem", "receiveDataToolStripMenuItem"}
+            For Each Name In {"ProgramToolStripMenuItem", "SettingToolStripMenuItem", "ChangePasswordToolStripMenuItem", "UpdateKernelToolStripMenuItem", "FirmwareVersionToolStripMenuItem", "UserIDToolStripMenuItem", "receiveDataToolStripMenuItem"}
                 Part(Of ToolStripMenuItem)(Window, Name).PerformClick()
             Next
         End Using
