@@ -97,88 +97,88 @@ Partial Public Class frmMenuForm
                 M(16) = Val("&H" & TextBox2.Text.Substring(0, 2))
                 M(17) = Val("&H" & TextBox2.Text.Substring(2, 2))
                 M(18) = Val("&H" & TextBox2.Text.Substring(4, 2))
-                M(7) = M(7) Or CByte(&H4)
+                M(7) = M(7) Or &H4
                 Button37.Image = ImageList1.Images(0)
                 Button38.Image = ImageList1.Images(1)
 
             End If
-            M(3) = IIf(CheckBox27.Checked, M(3) Or CByte(&H2), M(3) And CByte(&HFD))
-            M(30) = IIf(CheckBox26.Checked, M(30) And CByte(&HEF), M(30) Or CByte(&H10))
-            M(11) = IIf(CheckBox25.Checked, M(11) Or CByte(&H1), M(11) And CByte(&HFE))
-            M(3) = IIf(CheckBox30.Checked, M(3) Or CByte(&H8), M(3) And CByte(&HF7))
-            M(6) = IIf(RadioButton9.Checked, M(6) Or CByte(&H1), M(6) And CByte(&HFE))
-            M(6) = IIf(CheckBox29.Checked, M(6) Or CByte(&H2), M(6) And CByte(&HFD))
-            M(30) = IIf(CheckBox28.Checked, M(30) Or CByte(&H4), M(30) And CByte(&HFB))
-            M(3) = IIf(CheckBox32.Checked, M(3) Or CByte(&H4), M(3) And CByte(&HFB))
-            M(28) = IIf(CheckBox31.Checked, M(28) And CByte(&HF7), M(28) Or CByte(&H8))
-            M(3) = IIf(CheckBox34.Checked, M(3) Or CByte(&H10), M(3) And CByte(&HEF))
-            M(28) = IIf(CheckBox33.Checked, M(28) Or CByte(&H2), M(28) And CByte(&HFD))
+            M(3) = IIf(CheckBox27.Checked, M(3) Or &H2, M(3) And &HFD)
+            M(30) = IIf(CheckBox26.Checked, M(30) And &HEF, M(30) Or &H10)
+            M(11) = IIf(CheckBox25.Checked, M(11) Or &H1, M(11) And &HFE)
+            M(3) = IIf(CheckBox30.Checked, M(3) Or &H8, M(3) And &HF7)
+            M(6) = IIf(RadioButton9.Checked, M(6) Or &H1, M(6) And &HFE)
+            M(6) = IIf(CheckBox29.Checked, M(6) Or &H2, M(6) And &HFD)
+            M(30) = IIf(CheckBox28.Checked, M(30) Or &H4, M(30) And &HFB)
+            M(3) = IIf(CheckBox32.Checked, M(3) Or &H4, M(3) And &HFB)
+            M(28) = IIf(CheckBox31.Checked, M(28) And &HF7, M(28) Or &H8)
+            M(3) = IIf(CheckBox34.Checked, M(3) Or &H10, M(3) And &HEF)
+            M(28) = IIf(CheckBox33.Checked, M(28) Or &H2, M(28) And &HFD)
             If RadioButton12.Checked Then
                 ' Mask &HCF clears bits 4 and 5 only. The field they form takes &H10, &H00, or
                 ' &H20 when neither of these two radio buttons is checked.
-                M(6) = (M(6) And CByte(&HCF)) Or CByte(&H10)
+                M(6) = (M(6) And &HCF) Or &H10
             ElseIf RadioButton11.Checked Then
-                M(6) = (M(6) And CByte(&HCF)) Or CByte(&H0)
+                M(6) = (M(6) And &HCF) Or &H0
             Else
-                M(6) = (M(6) And CByte(&HCF)) Or CByte(&H20)
+                M(6) = (M(6) And &HCF) Or &H20
             End If
             If RadioButton16.Checked Then
                 ' Mask &H3F keeps the low six bits. Bits 6 and 7 take &H40, &H00, or &HC0 when
                 ' neither radio button is checked.
-                M(6) = (M(6) And CByte(&H3F)) Or CByte(&H40)
+                M(6) = (M(6) And &H3F) Or &H40
             ElseIf RadioButton15.Checked Then
-                M(6) = (M(6) And CByte(&H3F)) Or CByte(&H0)
+                M(6) = (M(6) And &H3F) Or &H0
             Else
-                M(6) = (M(6) And CByte(&H3F)) Or CByte(&HC0)
+                M(6) = (M(6) And &H3F) Or &HC0
             End If
 
-            M(2) = IIf(CheckBox36.Checked, M(2) Or CByte(&H10), M(2) And CByte(&HEF))
+            M(2) = IIf(CheckBox36.Checked, M(2) Or &H10, M(2) And &HEF)
             ' CheckBox35 sets or clears bits 6 and 7 together.
-            M(10) = IIf(CheckBox35.Checked, M(10) Or CByte(&HC0), M(10) And CByte(&H3F))
+            M(10) = IIf(CheckBox35.Checked, M(10) Or &HC0, M(10) And &H3F)
             ' The low two bits are cleared first so that adding 0 to 3 can never carry into bit 2
             ' or above. For example, if RadioButton17 is checked, the low bits become 2.
-            M(10) = M(10) And CByte(&HFC)
+            M(10) = M(10) And &HFC
             If RadioButton20.Checked Then
                 M(10) = M(10)
             ElseIf RadioButton18.Checked Then
-                M(10) = M(10) + CByte(&H1)
+                M(10) = M(10) + &H1
             ElseIf RadioButton17.Checked Then
-                M(10) = M(10) + CByte(&H2)
+                M(10) = M(10) + &H2
             Else
-                M(10) = M(10) + CByte(&H3)
+                M(10) = M(10) + &H3
             End If
 
             ' Bit 5 of M(2) is the Enable of both EAN-13 and UPC-A, set when either box is checked.
-            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
+            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or &H20, M(2) And &HDF)
             ' Bit 0 of M(3) is set when any one of these four boxes is checked.
-            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
-            M(12) = IIf(CheckBox38.Checked, M(12) Or CByte(&H4), M(12) And CByte(&HFB))
-            M(12) = IIf(CheckBox39.Checked, M(12) And CByte(&HFE), M(12) Or CByte(&H1))
-            M(12) = IIf(CheckBox42.Checked, M(12) And CByte(&HFD), M(12) Or CByte(&H2))
-            M(30) = IIf(CheckBox40.Checked, M(30) And CByte(&HFD), M(30) Or CByte(&H2))
-            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or CByte(&H20), M(2) And CByte(&HDF))
-            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
-            M(12) = IIf(CheckBox45.Checked, M(12) Or CByte(&H20), M(12) And CByte(&HDF))
-            M(12) = IIf(CheckBox44.Checked, M(12) And CByte(&HEF), M(12) Or CByte(&H10))
-            M(12) = IIf(CheckBox47.Checked, M(12) Or CByte(&H8), M(12) And CByte(&HF7))
-            M(2) = IIf(CheckBox52.Checked, M(2) Or CByte(&H40), M(2) And CByte(&HBF))
-            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
-            M(12) = IIf(CheckBox50.Checked, M(12) Or CByte(&H80), M(12) And CByte(&H7F))
-            M(12) = IIf(CheckBox49.Checked, M(12) And CByte(&HBF), M(12) Or CByte(&H40))
+            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or &H1, M(3) And &HFE)
+            M(12) = IIf(CheckBox38.Checked, M(12) Or &H4, M(12) And &HFB)
+            M(12) = IIf(CheckBox39.Checked, M(12) And &HFE, M(12) Or &H1)
+            M(12) = IIf(CheckBox42.Checked, M(12) And &HFD, M(12) Or &H2)
+            M(30) = IIf(CheckBox40.Checked, M(30) And &HFD, M(30) Or &H2)
+            M(2) = IIf(CheckBox43.Checked Or CheckBox48.Checked, M(2) Or &H20, M(2) And &HDF)
+            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or &H1, M(3) And &HFE)
+            M(12) = IIf(CheckBox45.Checked, M(12) Or &H20, M(12) And &HDF)
+            M(12) = IIf(CheckBox44.Checked, M(12) And &HEF, M(12) Or &H10)
+            M(12) = IIf(CheckBox47.Checked, M(12) Or &H8, M(12) And &HF7)
+            M(2) = IIf(CheckBox52.Checked, M(2) Or &H40, M(2) And &HBF)
+            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or &H1, M(3) And &HFE)
+            M(12) = IIf(CheckBox50.Checked, M(12) Or &H80, M(12) And &H7F)
+            M(12) = IIf(CheckBox49.Checked, M(12) And &HBF, M(12) Or &H40)
 
             ' Bit &H8 of M(13) is set for either Enable; bit &H2 of M(11) only for RadioButton23.
             If RadioButton21.Checked Then
-                M(11) = M(11) And CByte(&HFD)
-                M(13) = M(13) And CByte(&HF7)
+                M(11) = M(11) And &HFD
+                M(13) = M(13) And &HF7
             Else
-                M(11) = IIf(RadioButton23.Checked, M(11) Or CByte(&H2), M(11) And CByte(&HFD))
-                M(13) = M(13) Or CByte(&H8)
+                M(11) = IIf(RadioButton23.Checked, M(11) Or &H2, M(11) And &HFD)
+                M(13) = M(13) Or &H8
             End If
-            M(2) = IIf(CheckBox57.Checked, M(2) Or CByte(&H80), M(2) And CByte(&H7F))
-            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or CByte(&H1), M(3) And CByte(&HFE))
-            M(13) = IIf(CheckBox54.Checked, M(13) Or CByte(&H2), M(13) And CByte(&HFD))
-            M(13) = IIf(CheckBox53.Checked, M(13) And CByte(&HFE), M(13) Or CByte(&H1))
-            M(13) = IIf(CheckBox56.Checked, M(13) Or CByte(&H4), M(13) And CByte(&HFB))
+            M(2) = IIf(CheckBox57.Checked, M(2) Or &H80, M(2) And &H7F)
+            M(3) = IIf(CheckBox41.Checked Or CheckBox46.Checked Or CheckBox51.Checked Or CheckBox55.Checked, M(3) Or &H1, M(3) And &HFE)
+            M(13) = IIf(CheckBox54.Checked, M(13) Or &H2, M(13) And &HFD)
+            M(13) = IIf(CheckBox53.Checked, M(13) And &HFE, M(13) Or &H1)
+            M(13) = IIf(CheckBox56.Checked, M(13) Or &H4, M(13) And &HFB)
             ' The whole byte is replaced with either &H66 or 0, not a single bit.
             M(14) = IIf(CheckBox58.Checked, &H66, &H0)
             ' Each checked box stores its field as one hex value, and an unchecked box stores 0.
@@ -261,15 +261,15 @@ Partial Public Class frmMenuForm
             ' M(32) is rebuilt from zero, so bits 1 to 4 always end up cleared here. For example,
             ' with CheckBox76, CheckBox74 and CheckBox87 checked, the result is &H80 + &H20 + 1 =
             ' &HA1.
-            M(32) = IIf(CheckBox76.Checked, CByte(&H80), CByte(&H0)) + _
-            IIf(CheckBox75.Checked, CByte(&H40), CByte(&H0)) + _
-            IIf(CheckBox74.Checked, CByte(&H20), CByte(&H0))
-            M(32) = IIf(CheckBox87.Checked, M(32) Or CByte(&H1), M(32) And CByte(&HFE))
+            M(32) = IIf(CheckBox76.Checked, &H80, &H0) + _
+            IIf(CheckBox75.Checked, &H40, &H0) + _
+            IIf(CheckBox74.Checked, &H20, &H0)
+            M(32) = IIf(CheckBox87.Checked, M(32) Or &H1, M(32) And &HFE)
 
-            M(2) = IIf(CheckBox80.Checked, M(2) Or CByte(&H4), M(2) And CByte(&HFB))
-            M(7) = IIf(CheckBox79.Checked, M(7) Or CByte(&H10), M(7) And CByte(&HEF))
-            M(7) = IIf(CheckBox78.Checked, M(7) Or CByte(&H8), M(7) And CByte(&HF7))
-            M(4) = IIf(CheckBox77.Checked, M(4) Or CByte(&H4), M(4) And CByte(&HFB))
+            M(2) = IIf(CheckBox80.Checked, M(2) Or &H4, M(2) And &HFB)
+            M(7) = IIf(CheckBox79.Checked, M(7) Or &H10, M(7) And &HEF)
+            M(7) = IIf(CheckBox78.Checked, M(7) Or &H8, M(7) And &HF7)
+            M(4) = IIf(CheckBox77.Checked, M(4) Or &H4, M(4) And &HFB)
             ' This second code group works like the first. When its check fails, the rest of the
             ' save is skipped because everything below is nested in Else.
             If TextBox4.TextLength <> 4 Then
@@ -342,9 +342,9 @@ Partial Public Class frmMenuForm
                         Button42.Image = ImageList1.Images(0)
                         Button41.Image = ImageList1.Images(1)
                     End If
-                    M(3) = IIf(CheckBox86.Checked, M(3) Or CByte(&H20), M(3) And CByte(&HDF))
+                    M(3) = IIf(CheckBox86.Checked, M(3) Or &H20, M(3) And &HDF)
                     M(8) = IIf(CheckBox85.Checked, M(8) Or &H4, M(8) And &HFB)
-                    M(8) = IIf(CheckBox84.Checked, M(8) Or CByte(&H2), M(8) And CByte(&HFD))
+                    M(8) = IIf(CheckBox84.Checked, M(8) Or &H2, M(8) And &HFD)
                     If TextBox8.TextLength <> 4 Then
                         MsgBox("Barcode length must four characters. ", MsgBoxStyle.Exclamation)
                         tbcAPTemplate.SelectedIndex = 2

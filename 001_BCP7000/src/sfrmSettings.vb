@@ -125,10 +125,10 @@ Public Class sfrmSettings
             If OpenFileDialog1.FileName = "" Then Exit Sub
             ' A settings file must be exactly 24 characters, in the same layout that Save writes.
             ' Its contents are not otherwise checked.
-            If Len(My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName).ToString) <> 24 Then
+            If Len(My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)) <> 24 Then
                 MsgBox("Can't open file ! ", MsgBoxStyle.Critical, "Open")
             Else
-                SD = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName).ToString
+                SD = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
                 ' The clock bytes in characters 0–13 are skipped on load. The settings start at
                 ' offset 14. Each value must be within its slider's range (255, 60, 60 and 9999)
                 ' or the assignment throws.

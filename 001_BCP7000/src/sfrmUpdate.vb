@@ -35,7 +35,7 @@ Public Class sfrmUpdate
             MsgBox("Can't open folder ! ", MsgBoxStyle.Critical, "Open") : Exit Sub
         End If
 
-        ctrlBCP.PortName = cbbCOMPorts.Text()
+        ctrlBCP.PortName = cbbCOMPorts.Text
         ctrlBCP.BaudRate = Val(ComboBox1.Text)
 
         ' UpdateKernel runs on the UI thread, so pending repaints are flushed before it blocks.
@@ -60,6 +60,6 @@ Public Class sfrmUpdate
     End Sub
 
     Private Sub cbbCOMPorts_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbbCOMPorts.SelectedIndexChanged
-        MyCOMPort = cbbCOMPorts.Text()
+        MyCOMPort = cbbCOMPorts.Text
     End Sub
 End Class

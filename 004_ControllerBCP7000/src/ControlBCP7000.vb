@@ -93,7 +93,7 @@ End Property
 Private Function LoadVal(ByVal mFileName As String) As Boolean
     ' This read runs before On Error is set. A missing or unreadable file therefore throws out of
     ' LoadVal, and out of DownloadProgram, whose call sits outside its Try.
-    Dim Txt As String = My.Computer.FileSystem.ReadAllText(mFileName).ToString
+    Dim Txt As String = My.Computer.FileSystem.ReadAllText(mFileName)
     Dim I As Integer
     Dim J As Integer
 
