@@ -52,7 +52,7 @@ Dim S As StringBuilder
 &H2, &H0, &H33, &H0, &H63, &H10}
 
 Dim mData As String = ""
-Dim MCPUS As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing)
+Dim mProcessorName As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\HARDWARE\DESCRIPTION\System\CentralProcessor\0", "ProcessorNameString", Nothing)
 
 Private mBaudRate As Integer = 19200
 
@@ -216,7 +216,7 @@ Public Function DownloadProgram(ByVal mPass As String, ByVal mFile As String) As
     Dim Count As Integer
     Dim mData(0) As Byte
     Dim S() As Byte
-    Dim pBar As New sfrmPprgressBar
+    Dim pBar As New sfrmProgressBar
 
     ' Len(Nothing) is 0, so a null password passes and is sent as ten spaces.
     If Len(mPass) > 10 Then Return False
@@ -715,7 +715,7 @@ Public Function UpdateKernel(ByVal mPass As String, ByVal mPath As String) As Bo
     Dim j As Long
     Dim B() As Byte
     Dim K As Long
-    Dim pBar As New sfrmPprgressBar
+    Dim pBar As New sfrmProgressBar
 
     If Len(mPass) > 10 Then Return False
     mPath = mPath + IIf(Right(mPath, 1) = "\", "", "\")
@@ -837,7 +837,7 @@ Public Function KernelVersion(ByVal mPass As String) As String
     Dim Ver As String
     Dim T
 
-    Dim pBar As New sfrmPprgressBar
+    Dim pBar As New sfrmProgressBar
 
     If Len(mPass) > 10 Then Return "Invalid Password"
 
@@ -950,7 +950,7 @@ Public Function ReceiveData(ByVal mPass As String, ByRef X() As Byte) As Boolean
     Dim Header As String
     Dim T
 
-    Dim pBar As New sfrmPprgressBar
+    Dim pBar As New sfrmProgressBar
 
     If Len(mPass) > 10 Then
         MsgBox("Invalid Password")

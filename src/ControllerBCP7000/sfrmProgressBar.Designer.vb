@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class sfrmPprgressBar
+Partial Class sfrmProgressBar
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -30,7 +30,7 @@ Partial Class sfrmPprgressBar
         Me.ProgressBar1.Size = New System.Drawing.Size(397, 34)
         Me.ProgressBar1.TabIndex = 0
         '
-        'sfrmPprgressBar
+        'sfrmProgressBar
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
@@ -41,7 +41,7 @@ Partial Class sfrmPprgressBar
         Me.Controls.Add(Me.ProgressBar1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Margin = New System.Windows.Forms.Padding(4)
-        Me.Name = "sfrmPprgressBar"
+        Me.Name = "sfrmProgressBar"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = ">>> Downloading data . . . . . ."
         Me.TopMost = True
