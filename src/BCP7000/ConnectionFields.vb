@@ -1,7 +1,7 @@
 ''' <summary>
-''' The connection fields that sfrmKernelVersion, sfrmUserID and sfrmBrowse share with the other
-''' dialogs: the serial ports preselecting MyCOMPort, the baud rate cBaudRate and the password,
-''' filled in when it is memorized.
+''' The connection fields that every dialog talking to the terminal shares: the serial ports
+''' preselecting MyCOMPort, the baud rate cBaudRate and the password, filled in only when it is
+''' memorized.
 ''' </summary>
 Friend Module ConnectionFields
     Friend Sub FillConnection(ByVal Ports As ComboBox, ByVal BaudRates As ComboBox, ByVal Password As TextBox)
@@ -13,7 +13,10 @@ Friend Module ConnectionFields
             Ports.Items.Add(My.Computer.Ports.SerialPortNames(i))
             If My.Computer.Ports.SerialPortNames(i) = MyCOMPort Then b = True
         Next
-        ' As in the other dialogs, no port is chosen when none is listed.
+        ' A saved port that is no longer present falls back to the first one listed, and to none
+        ' when no port is listed. Setting Text on a drop-down list selects the matching item and
+        ' raises SelectedIndexChanged, which writes MyCOMPort, and likewise cBaudRate for a listed
+        ' rate; a rate not in the list selects nothing.
         Ports.Text = If(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
         BaudRates.Text = cBaudRate.ToString
     End Sub

@@ -6,28 +6,7 @@ Public Class sfrmDownload
     ''' back.
     ''' </summary>
     Private Sub sfrmDownload_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim I As Integer
-        Dim mIsPortExist As Boolean = False
-
-        ' IIf evaluates both arguments, so mPassword is read even when mPswdM is False.
-        tbPassword.Text = IIf(mPswdM, mPassword, "")
-
-        cbbCOMPorts.Items.Clear()
-        For I = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(I))
-            If My.Computer.Ports.SerialPortNames(I) = MyCOMPort Then
-                mIsPortExist = True
-            End If
-        Next
-        ' A saved port that is no longer present falls back to the first one listed, and to none
-        ' when no port is listed. Setting Text on a DropDownList selects the matching item and raises
-        ' SelectedIndexChanged, which writes MyCOMPort.
-        cbbCOMPorts.Text = If(mIsPortExist, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
-
-        '  BaudRate
-        ComboBox1.Text = cBaudRate.ToString
-
-
+        FillConnection(cbbCOMPorts, ComboBox1, tbPassword)
     End Sub
 
     ''' <summary>

@@ -37,23 +37,10 @@ Public Class sfrmPassword
 
     End Sub
     Private Sub sfrmPassword_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Dim isFindMyPort As Boolean = False
-
-        ' The current password is filled in only when memorizing is on.
-        tbPassword.Text = IIf(mPswdM, mPassword, "")
+        FillConnection(cbbCOMPorts, ComboBox1, tbPassword)
         tbNewPassword.Text = ""
         tbConfirmPassword.Text = ""
-        cbbCOMPorts.Items.Clear()
-        For i = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(i))
-            If (My.Computer.Ports.SerialPortNames(i) = MyCOMPort) Then
-                isFindMyPort = True
-            End If
-        Next
         ckbPswdM.Checked = mPswdM
-        ' With no serial port listed, no port is chosen.
-        cbbCOMPorts.Text = If(isFindMyPort, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
-        ComboBox1.Text = cBaudRate.ToString
     End Sub
 
     Private Sub tbPassword_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbPassword.Enter

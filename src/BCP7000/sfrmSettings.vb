@@ -3,19 +3,7 @@ Public Class sfrmSettings
     Dim ctrlBCP As New ControlBCP7000
     Dim SD As String
     Private Sub sfrmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim b As Boolean = False
-        tbPassword.Text = IIf(mPswdM, mPassword, "")
-
-        cbbCOMPorts.Items.Clear()
-        For i As Integer = 0 To My.Computer.Ports.SerialPortNames.Count - 1
-            cbbCOMPorts.Items.Add(My.Computer.Ports.SerialPortNames(i))
-            If (My.Computer.Ports.SerialPortNames(i) = MyCOMPort) Then
-                b = True
-            End If
-        Next
-        cbbCOMPorts.Text = If(b, IIf(MyCOMPort = "", My.Computer.Ports.SerialPortNames(0), MyCOMPort), My.Computer.Ports.SerialPortNames.FirstOrDefault())
-
-        ComboBox1.Text = cBaudRate.ToString()
+        FillConnection(cbbCOMPorts, ComboBox1, tbPassword)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
